@@ -1,0 +1,4 @@
+Partial Class Windows_Environment_Assessment_Standard
+    Inherits System.Windows.Forms.Form
+
+End Class
