@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Mono with a virtual screen.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build tests/ObreLia.Tests.vbproj -nologo -v quiet
+export MONO_IOMAP=all
+xvfb-run -a mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+    tests/bin/Debug/net48/ObreLia.Tests.dll "$@"
