@@ -17,6 +17,9 @@ Imports System.Runtime.InteropServices
 
 <Assembly: ComVisible(False)>
 
+' The tests drive the forms and their controls, which are Friend.
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("ObreLia.Tests")>
+
 ' Version information for an assembly consists of the following four values:
 '
 '      Major Version
