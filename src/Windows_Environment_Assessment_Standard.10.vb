@@ -7,6 +7,90 @@ Partial Public Class Windows_Environment_Assessment_Standard
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Fills lstVideoInformation with one group per Win32_VideoController object, the strVid*
+    ''' fields and the controller and screen labels, and when ToLog is True writes the labels and
+    ''' rows to the log as the Copy button lays them out. The tab has no Cancel button.
+    ''' </summary>
+    Private Sub GetVideoInformationToLog(ToLog As Boolean)
+        ' Any runtime error resumes at the next statement, so the Populate button is restored.
+        On Error GoTo GetVideoInformationToLog_Error
+
+        btnPopulateVideoInformation.Enabled = False
+        ManagementInfoToListView("Win32_VideoController", lstVideoInformation, True, 200, 2000, False)
+        ResizeListViewColumns(lstVideoInformation, ColumnHeaderAutoResizeStyle.HeaderSize)
+
+        strVidController.Clear()
+        strVidRam.Clear()
+        strVidRefreshRate.Clear()
+        strVidScreenColors.Clear()
+        For Each objVideoController As ManagementObject In New ManagementObjectSearcher("SELECT * FROM Win32_VideoController").Get()
+            strVidController.Add(objVideoController("Name") & "")
+            strVidRam.Add(objVideoController("AdapterRAM") & "")
+            strVidRefreshRate.Add(objVideoController("CurrentRefreshRate") & "")
+            strVidScreenColors.Add(objVideoController("CurrentNumberOfColors") & "")
+        Next
+        intVidNumberOfControllers = strVidController.Count
+
+        ' The primary screen has no GetVid function; the others give "" when that screen is absent.
+        strVidPrimaryScreenDimensions = Screen.PrimaryScreen.Bounds.Width & " x " & Screen.PrimaryScreen.Bounds.Height
+        strVidPrimaryScreenWorkingArea = Screen.PrimaryScreen.WorkingArea.Width & " x " & Screen.PrimaryScreen.WorkingArea.Height
+        strVidSecondaryScreenDimensions = GetVidSecondaryScreenDimensions()
+        strVidSecondaryScreenWorkingArea = GetVidSecondaryScreenWorkingArea()
+        strVidTertiaryScreenDimensions = GetVidTertiaryScreenDimensions()
+        strVidTertiaryScreenWorkingArea = GetVidTertiaryScreenWorkingArea()
+        strVidQuaternaryScreenDimensions = GetVidQuaternaryScreenDimensions()
+        strVidQuaternaryScreenWorkingArea = GetVidQuaternaryScreenWorkingArea()
+
+        ' Each label carries its caption, because the Copy button copies label texts as they
+        ' stand; a screen that is absent leaves its labels empty, as the Copy button expects.
+        lblNumberControllers.Text = "Number of Controllers: " & intVidNumberOfControllers
+        lblNumberOfScreens.Text = "Number of Screens: " & Screen.AllScreens.Count
+        lblPrimaryScreenDimensions.Text = "Primary Screen Dimensions: " & strVidPrimaryScreenDimensions
+        lblPrimaryScreenWorkingArea.Text = "Primary Screen Working Area: " & strVidPrimaryScreenWorkingArea
+        If strVidSecondaryScreenDimensions <> "" Then
+            lblSecondaryScreenDimensions.Text = "Secondary Screen Dimensions: " & strVidSecondaryScreenDimensions
+            lblSecondaryScreenWorkingArea.Text = "Secondary Screen Working Area: " & strVidSecondaryScreenWorkingArea
+        End If
+        If strVidTertiaryScreenDimensions <> "" Then
+            lblTertiaryScreenDimensions.Text = "Tertiary Screen Dimensions: " & strVidTertiaryScreenDimensions
+            lblTertiaryScreenWorkingArea.Text = "Tertiary Screen Working Area: " & strVidTertiaryScreenWorkingArea
+        End If
+        If strVidQuaternaryScreenDimensions <> "" Then
+            lblQuatnernaryScreenDimensions.Text = "Quaternary Screen Dimensions: " & strVidQuaternaryScreenDimensions
+            lblQuatnernaryScreenWorkingArea.Text = "Quaternary Screen Working Area: " & strVidQuaternaryScreenWorkingArea
+        End If
+
+        If ToLog = True Then
+            Dim log As String = lblNumberControllers.Text & vbNewLine & lblNumberOfScreens.Text & vbNewLine
+            Dim prevGroupName As String = ""
+            For Each lblScreen As Label In {lblPrimaryScreenDimensions, lblPrimaryScreenWorkingArea, lblSecondaryScreenDimensions, lblSecondaryScreenWorkingArea, lblTertiaryScreenDimensions, lblTertiaryScreenWorkingArea, lblQuatnernaryScreenDimensions, lblQuatnernaryScreenWorkingArea}
+                If lblScreen.Text <> "" Then log += lblScreen.Text & vbNewLine
+            Next
+            For i As Integer = 0 To lstVideoInformation.Items.Count - 1
+                ' A header is written each time the group changes.
+                If prevGroupName <> lstVideoInformation.Items(i).Group.ToString Then
+                    prevGroupName = lstVideoInformation.Items(i).Group.ToString
+                    log += vbNewLine & "-----" & prevGroupName & "-----" & vbNewLine
+                End If
+                log += lstVideoInformation.Items(i).Text & ": " & lstVideoInformation.Items(i).SubItems(1).Text & vbNewLine
+                Application.DoEvents()
+            Next
+            WriteLogBlankLine()
+            WriteLogSectionHeader("Video Information")
+            WriteLogDivider()
+            WriteToLog(log, "")
+            WriteLogBlankLine()
+            WriteLogSectionHeader("End Of Video Information")
+            WriteLogBlankLine()
+        End If
+        btnPopulateVideoInformation.Enabled = True
+        Exit Sub
+
+GetVideoInformationToLog_Error:
+        Resume Next
+    End Sub
+
+    ''' <summary>
     ''' Returns the size of the fourth screen, or an empty string when fewer than four screens are
     ''' attached.
     ''' </summary>

@@ -790,4 +790,212 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
     End Sub
 
+    ''' <summary>
+    ''' Collects the local and mapped logical disks and, when blnDoTabs is set, shows them in
+    ''' dtaStoragePhysicalInformation with the drive's names and type first.
+    ''' </summary>
+    Private Sub BtnPopulateStoragePhysicalInformation_Click(sender As Object, e As EventArgs) Handles btnPopulateStoragePhysicalInformation.Click
+
+        'Clear data grids so the next time they are built fresh data is collected.
+        BtnClearInfoStoragePhysicalInformation_Click(Nothing, Nothing)
+
+        GetStoragePhysicalInformationToLog(False)
+
+        If blnDoTabs Then
+
+            If lstStoragePhysicalInformation.Items.Count = 0 Then
+
+                Exit Sub
+
+            End If
+
+            'Import the information collected into a data grid in the data tab for easy display.
+            CopyInformationIntoDataGrid(lstStoragePhysicalInformation, dtaStoragePhysicalInformation)
+
+            dtaStoragePhysicalInformation.AutoGenerateColumns = False
+
+            'Now that we know we have data rearrange the colum display order for readability.
+            dtaStoragePhysicalInformation.Columns("Item #").DisplayIndex = 0
+            dtaStoragePhysicalInformation.Columns("Name").DisplayIndex = 1
+            dtaStoragePhysicalInformation.Columns("Volume Name").DisplayIndex = 2
+            dtaStoragePhysicalInformation.Columns("Description").DisplayIndex = 3
+            dtaStoragePhysicalInformation.Columns("Drive Type").DisplayIndex = 4
+            dtaStoragePhysicalInformation.Columns("File System").DisplayIndex = 5
+            dtaStoragePhysicalInformation.Columns("Provider Name").DisplayIndex = 6
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Collects local folder shares and, when blnDoTabs is set, shows them in dtaStorageShares in
+    ''' the same column order as the printer shares grid.
+    ''' </summary>
+    Private Sub BtnPopulateStorageShares_Click(sender As Object, e As EventArgs) Handles btnPopulateStorageShares.Click
+
+        'Clear data grids so the next time they are built fresh data is collected.
+        BtnClearInfoStorageShares_Click(Nothing, Nothing)
+
+        GetLocalShareInformationStorage(False)
+
+        If blnDoTabs Then
+
+            If lstStorageShares.Items.Count = 0 Then
+
+                Exit Sub
+
+            End If
+
+            'Import the information collected into a data grid in the data tab for easy display.
+            CopyInformationIntoDataGrid(lstStorageShares, dtaStorageShares)
+
+            dtaStorageShares.AutoGenerateColumns = False
+
+            'Now that we know we have data rearrange the colum display order for readability.
+            dtaStorageShares.Columns("Item #").DisplayIndex = 0
+            dtaStorageShares.Columns("Name").DisplayIndex = 1
+            dtaStorageShares.Columns("Path").DisplayIndex = 2
+            dtaStorageShares.Columns("Description").DisplayIndex = 3
+            dtaStorageShares.Columns("Allow Maximum").DisplayIndex = 4
+            dtaStorageShares.Columns("Status").DisplayIndex = 5
+            dtaStorageShares.Columns("Caption").DisplayIndex = 6
+            dtaStorageShares.Columns("Type").DisplayIndex = 7
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Collects USB controllers and, when blnDoTabs is set, shows them in
+    ''' dtaUSBControllerInformation with the Config Manager and Caption columns hidden at the end.
+    ''' </summary>
+    Private Sub btnPopulateUSBControllerInformation_Click(sender As Object, e As EventArgs) Handles btnPopulateUSBControllerInformation.Click
+
+        'Clear data grids so the next time they are built fresh data is collected.
+        btnClearInfoUSBControllerInformation_Click(Nothing, Nothing)
+
+        GetUSBControllerInformationToLog(False)
+
+        If blnDoTabs Then
+
+            If lstUSBControllerInformation.Items.Count = 0 Then
+
+                Exit Sub
+
+            End If
+
+            'Import the information collected into a data grid in the data tab for easy display.
+            CopyInformationIntoDataGrid(lstUSBControllerInformation, dtaUSBControllerInformation)
+
+            dtaUSBControllerInformation.AutoGenerateColumns = False
+
+            'Now that we know we have data rearrange the colum display order for readability.
+            dtaUSBControllerInformation.Columns("Item #").DisplayIndex = 0
+            dtaUSBControllerInformation.Columns("Name").DisplayIndex = 1
+            dtaUSBControllerInformation.Columns("Manufacturer").DisplayIndex = 2
+            dtaUSBControllerInformation.Columns("Description").DisplayIndex = 3
+            dtaUSBControllerInformation.Columns("Protocol Supported").DisplayIndex = 4
+            dtaUSBControllerInformation.Columns("Status").DisplayIndex = 5
+            dtaUSBControllerInformation.Columns("DeviceID").DisplayIndex = 6
+            dtaUSBControllerInformation.Columns("PNP DeviceID").DisplayIndex = 7
+            dtaUSBControllerInformation.Columns("System Name").DisplayIndex = 8
+            dtaUSBControllerInformation.Columns("Creation Class Name").DisplayIndex = 9
+            dtaUSBControllerInformation.Columns("System Creation Class Name").DisplayIndex = 10
+            dtaUSBControllerInformation.Columns("Config Manager Error Code").DisplayIndex = 11
+            dtaUSBControllerInformation.Columns("Config Manager Error Code").Visible = False
+            dtaUSBControllerInformation.Columns("Config Manager User Config").DisplayIndex = 12
+            dtaUSBControllerInformation.Columns("Config Manager User Config").Visible = False
+            dtaUSBControllerInformation.Columns("Caption").DisplayIndex = 13
+            dtaUSBControllerInformation.Columns("Caption").Visible = False
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Collects USB hubs and, when blnDoTabs is set, shows them in dtaUSBHubInformation with the
+    ''' Config Manager and Caption columns hidden at the end.
+    ''' </summary>
+    Private Sub btnPopulateUSBHubInformation_Click(sender As Object, e As EventArgs) Handles btnPopulateUSBHubInformation.Click
+
+        'Clear data grids so the next time they are built fresh data is collected.
+        btnClearInfoUSBHubInformation_Click(Nothing, Nothing)
+
+        GetUSBHubInformationToLog(False)
+
+        If blnDoTabs Then
+
+            If lstUSBHubInformation.Items.Count = 0 Then
+
+                Exit Sub
+
+            End If
+
+            'Import the information collected into a data grid in the data tab for easy display.
+            CopyInformationIntoDataGrid(lstUSBHubInformation, dtaUSBHubInformation)
+
+            dtaUSBHubInformation.AutoGenerateColumns = False
+
+            'Now that we know we have data rearrange the colum display order for readability.
+            dtaUSBHubInformation.Columns("Item #").DisplayIndex = 0
+            dtaUSBHubInformation.Columns("Name").DisplayIndex = 1
+            dtaUSBHubInformation.Columns("Description").DisplayIndex = 2
+            dtaUSBHubInformation.Columns("Status").DisplayIndex = 3
+            dtaUSBHubInformation.Columns("DeviceID").DisplayIndex = 4
+            dtaUSBHubInformation.Columns("PNP DeviceID").DisplayIndex = 5
+            dtaUSBHubInformation.Columns("System Name").DisplayIndex = 6
+            dtaUSBHubInformation.Columns("Creation Class Name").DisplayIndex = 7
+            dtaUSBHubInformation.Columns("System Creation Class Name").DisplayIndex = 8
+            dtaUSBHubInformation.Columns("Config Manager Error Code").DisplayIndex = 9
+            dtaUSBHubInformation.Columns("Config Manager Error Code").Visible = False
+            dtaUSBHubInformation.Columns("Config Manager User Config").DisplayIndex = 10
+            dtaUSBHubInformation.Columns("Config Manager User Config").Visible = False
+            dtaUSBHubInformation.Columns("Caption").DisplayIndex = 11
+            dtaUSBHubInformation.Columns("Caption").Visible = False
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Collects video controllers and screens and, when blnDoTabs is set, shows the controllers in
+    ''' dtaVideoInformation with Caption hidden at the end.
+    ''' </summary>
+    Private Sub btnPopulateVideoInformation_Click(sender As Object, e As EventArgs) Handles btnPopulateVideoInformation.Click
+
+        'Clear data grids so the next time they are built fresh data is collected.
+        btnClearInfoVideoInformation_Click(Nothing, Nothing)
+
+        GetVideoInformationToLog(False)
+
+        If blnDoTabs Then
+
+            If lstVideoInformation.Items.Count = 0 Then
+
+                Exit Sub
+
+            End If
+
+            'Import the information collected into a data grid in the data tab for easy display.
+            CopyInformationIntoDataGrid(lstVideoInformation, dtaVideoInformation)
+
+            dtaVideoInformation.AutoGenerateColumns = False
+
+            'Now that we know we have data rearrange the colum display order for readability.
+            dtaVideoInformation.Columns("Item #").DisplayIndex = 0
+            dtaVideoInformation.Columns("Name").DisplayIndex = 1
+            dtaVideoInformation.Columns("Adapter Compatibility").DisplayIndex = 2
+            dtaVideoInformation.Columns("AdapterRAM").DisplayIndex = 3
+            dtaVideoInformation.Columns("Driver Version").DisplayIndex = 4
+            dtaVideoInformation.Columns("Driver Date").DisplayIndex = 5
+            dtaVideoInformation.Columns("Status").DisplayIndex = 6
+            dtaVideoInformation.Columns("DeviceID").DisplayIndex = 7
+            dtaVideoInformation.Columns("PNP DeviceID").DisplayIndex = 8
+            dtaVideoInformation.Columns("Caption").DisplayIndex = 9
+            dtaVideoInformation.Columns("Caption").Visible = False
+
+        End If
+
+    End Sub
+
 End Class

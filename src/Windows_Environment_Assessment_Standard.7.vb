@@ -2,6 +2,75 @@ Partial Public Class Windows_Environment_Assessment_Standard
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Same mirroring for Cancel, from the current tab's own Cancel button.
+    ''' </summary>
+    Private Sub EnableMnuActionCancel()
+        On Error GoTo Error_Routine
+
+        Select Case tabCtlInformation.SelectedTab.Name
+            Case tabAudioDevices.Name
+                mnuActionCancel.Enabled = btnCancelAudioDevices.Enabled
+            Case tabCDDVDInformation.Name
+                mnuActionCancel.Enabled = btnCancelCDDVDInformation.Enabled
+            Case tabDriversMicrosoft.Name
+                mnuActionCancel.Enabled = btnCancelDriversMicrosoft.Enabled
+            Case tabDriversOEM.Name
+                mnuActionCancel.Enabled = btnCancelDriversOEM.Enabled
+            Case tabEnvironmentalVariablesSystem.Name
+                mnuActionCancel.Enabled = btnCancelEnvironmentalVariablesSystem.Enabled
+            Case tabEnvironmentalVariablesUser.Name
+                mnuActionCancel.Enabled = btnCancelEnvironmentalVariablesUser.Enabled
+            Case tabFileAssociations.Name
+                mnuActionCancel.Enabled = btnCancelFileAssociations.Enabled
+            Case tabSpecialFolders.Name
+                mnuActionCancel.Enabled = btnCancelSpecialFolders.Enabled
+            Case tabEventErrorLogs.Name
+                mnuActionCancel.Enabled = btnCancelEventErrorLogs.Enabled
+            Case tabInstalledApplications.Name
+                mnuActionCancel.Enabled = btnCancelInstalledApplications.Enabled
+            Case tabIPV4NetworkTables.Name
+                mnuActionCancel.Enabled = btnCancelIPV4NetworkTables.Enabled
+            Case tabMemoryPhysicalInformation.Name
+                mnuActionCancel.Enabled = btnCancelMemoryPhysical.Enabled
+            Case tabNetworkAdapters.Name
+                mnuActionCancel.Enabled = btnCancelNetworkAdapters.Enabled
+            Case tabPrinterDriversInformation.Name
+                mnuActionCancel.Enabled = btnCancelPrinterDrivers.Enabled
+            Case tabPrinterInformation.Name
+                mnuActionCancel.Enabled = btnCancelPrinterInformation.Enabled
+            Case tabPrinterShares.Name
+                mnuActionCancel.Enabled = btnCancelPrinterShares.Enabled
+            Case tabPrintJobsInformation.Name
+                mnuActionCancel.Enabled = btnCancelPrintJobs.Enabled
+            Case tabRunningProcesses.Name
+                mnuActionCancel.Enabled = btnCancelRunningProcesses.Enabled
+            Case tabReliabilityRecords.Name
+                mnuActionCancel.Enabled = btnCancelReliabilityRecords.Enabled
+            Case tabServicesInformation.Name
+                mnuActionCancel.Enabled = btnCancelServicesInformation.Enabled
+            Case tabStartupCommands.Name
+                mnuActionCancel.Enabled = btnCancelStartupCommands.Enabled
+            Case tabStorageInformation.Name
+                mnuActionCancel.Enabled = btnCancelStorageInformation.Enabled
+            Case tabStorageLogicalToPhysicalMapping.Name
+                mnuActionCancel.Enabled = btnCancelStorageLogicalToPhysicalMapping.Enabled
+            Case tabStoragePhysicalInformation.Name
+                mnuActionCancel.Enabled = btnCancelStoragePhysicalInformation.Enabled
+            Case tabStorageShares.Name
+                mnuActionCancel.Enabled = btnCancelStorageShares.Enabled
+            ' Tabs without a Cancel button, such as CPU, BIOS, Video, Multimedia Codecs and the USB
+            ' tabs, disable the menu item.
+            Case Else
+                mnuActionCancel.Enabled = False
+        End Select
+
+        Exit Sub
+
+Error_Routine:
+        Resume Next
+    End Sub
+
+    ''' <summary>
     ''' Mirrors the enabled state of the current tab's own Clear button onto the Action menu's Clear
     ''' item, so the menu never offers a clear the tab itself would refuse.
     ''' </summary>
