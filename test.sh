@@ -4,5 +4,9 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build tests/ObreLia.Tests.vbproj -nologo -v quiet
 export MONO_IOMAP=all
+# A registry of its own for the run (HKEY_LOCAL_MACHINE), so the tests' values stay out of the machine's.
+MONO_REGISTRY_PATH="$(mktemp -d)"
+export MONO_REGISTRY_PATH
+trap 'rm -rf "$MONO_REGISTRY_PATH"' EXIT
 xvfb-run -a mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
     tests/bin/Debug/net48/ObreLia.Tests.dll "$@"

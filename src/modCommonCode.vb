@@ -370,6 +370,34 @@ converterror:
 
     End Sub
 
+    ''' <summary>
+    ''' Copies the list as text: the title, a divider, a "-----group-----" heading each time the group
+    ''' changes, and "name: value" for each item, as the sibling copy handlers do.
+    ''' </summary>
+    Public Sub CopyListViewToClipBoard(ListViewName As ListView, TypeOfItem As String)
+
+        Dim strInformation As String = TypeOfItem & vbNewLine & "----------------------------------------" & vbNewLine
+        Dim strGroupTracker As String = ""
+
+        For Each Item As ListViewItem In ListViewName.Items
+            If strGroupTracker <> Item.Group.ToString Then
+                strGroupTracker = Item.Group.ToString
+                strInformation = strInformation & vbNewLine & "-----" & strGroupTracker & "-----" & vbNewLine
+            End If
+            strInformation = strInformation & Item.Text & ": " & Item.SubItems(1).Text & vbNewLine
+        Next
+
+        Clipboard.SetText(strInformation)
+        Windows_Environment_Assessment_Standard.NotifyIcon.BalloonTipTitle = "Copied To Clipboard"
+        Windows_Environment_Assessment_Standard.NotifyIcon.BalloonTipText = "The '" & TypeOfItem & "' has been copied to the Clipboard"
+        Windows_Environment_Assessment_Standard.NotifyIcon.Text = "The information has been copied to the Clipboard"
+        Windows_Environment_Assessment_Standard.NotifyIcon.BalloonTipIcon = ToolTipIcon.Info
+        Windows_Environment_Assessment_Standard.NotifyIcon.Visible = True
+        Windows_Environment_Assessment_Standard.NotifyIcon.ShowBalloonTip(10000)
+        Application.DoEvents()
+
+    End Sub
+
     Public Sub ManagementInfoToListView(ByVal win32Class As String, ByRef listView As ListView, ByVal skipEmptyValues As Boolean, ByVal firstColumnHeaderWidth As Integer, ByVal secondColumnHeaderWidth As Integer, ByVal CancelRaised As Boolean, Optional ByRef CounterDisplay As Label = Nothing)
 
         'populates the given ListView with a two column listing of the propertis, values 
@@ -742,6 +770,31 @@ errorhandler:
 
     End Sub
 
+    ''' <summary>
+    ''' Err.Number and Err.Description of the error being handled, for WriteToErrorLogFile.
+    ''' </summary>
+    Public Function ERROR_NUMBER_AND_DESCRIPTION() As String
+        Return "Error " & Err.Number & ": " & Err.Description
+    End Function
+
+    ''' <summary>
+    ''' Appends a dated line naming the section and its error to the error log in LoggingPathInUse,
+    ''' beside the report. Called from error handlers, so a log that cannot be written is skipped.
+    ''' </summary>
+    Public Sub WriteToErrorLogFile(Section As String, ErrorNumber As String)
+
+        On Error Resume Next
+
+        Directory.CreateDirectory(LoggingPathInUse)
+        File.AppendAllText(Path.Combine(LoggingPathInUse, "[" & strCompanyBranding & "_WEA_Errors].txt"), Date.Now.ToLongDateString & " " & Date.Now.ToLongTimeString & " - " & Section & " - " & ErrorNumber & vbNewLine)
+
+    End Sub
+
+    ''' <summary>
+    ''' The branding name: it names the logging folder and the report files "[<branding>_WEA]*.txt".
+    ''' A constant, because LoggingFilePath reads it while the module's fields are initialised.
+    ''' </summary>
+    Public Const strCompanyBranding As String = "ObreLia"
     Public LoggingFileName As String
     Public LoggingFileNameBase As String
     Public LoggingFilePath As String = String.Format(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\" & strCompanyBranding & "\" & My.Application.Info.Title & "\LOGS\")
@@ -1165,4 +1218,76 @@ ReturnLogWriteError:
         Resume Next
 
     End Sub
+
+    ''' <summary>
+    ''' The text of a Win32_BIOS BiosCharacteristics code (the SMBIOS characteristics list); the
+    ''' reserved codes and any code out of the list give "".
+    ''' </summary>
+    Public Function ReturnBiosFeature(Code As Integer) As String
+
+        Dim Features() As String = {
+            "", "", "Unknown", "BIOS Characteristics Not Supported", "ISA is supported",
+            "MCA is supported", "EISA is supported", "PCI is supported",
+            "PC Card (PCMCIA) is supported", "Plug and Play is supported", "APM is supported",
+            "BIOS is Upgradeable (Flash)", "BIOS shadowing is allowed", "VL-VESA is supported",
+            "ESCD support is available", "Boot from CD is supported",
+            "Selectable Boot is supported", "BIOS ROM is socketed",
+            "Boot From PC Card (PCMCIA) is supported",
+            "EDD (Enhanced Disk Drive) Specification is supported",
+            "Int 13h - Japanese Floppy for NEC 9800 1.2mb (3.5"", 1k Bytes/Sector, 360 RPM) is supported",
+            "Int 13h - Japanese Floppy for Toshiba 1.2mb (3.5"", 360 RPM) is supported",
+            "Int 13h - 5.25"" / 360 KB Floppy Services are supported",
+            "Int 13h - 5.25"" /1.2MB Floppy Services are supported",
+            "Int 13h - 3.5"" / 720 KB Floppy Services are supported",
+            "Int 13h - 3.5"" / 2.88 MB Floppy Services are supported",
+            "Int 5h, Print Screen Service is supported",
+            "Int 9h, 8042 Keyboard services are supported",
+            "Int 14h, Serial Services are supported", "Int 17h, printer services are supported",
+            "Int 10h, CGA/Mono Video Services are supported", "NEC PC-98", "ACPI is supported",
+            "USB Legacy is supported", "AGP is supported", "I2O boot is supported",
+            "LS-120 boot is supported", "ATAPI ZIP Drive boot is supported",
+            "1394 boot is supported", "Smart Battery is supported"}
+
+        If Code < 0 Or Code > UBound(Features) Then Return ""
+        Return Features(Code)
+
+    End Function
+
+    Public Function GetOSProductId() As String
+
+        Return Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "ProductId", "").ToString
+
+    End Function
+
+    ''' <summary>
+    ''' Decodes the product key from bytes 52 to 66 of DigitalProductId: a 25-digit base-24 number
+    ''' over the key alphabet. From Windows 8 on, bit 3 of byte 66 is set and the number's first
+    ''' digit gives where the letter N goes among the other 24.
+    ''' </summary>
+    Public Function GetOSProductKey() As String
+
+        Dim DigitalProductId() As Byte = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "DigitalProductId", Nothing)
+        Dim KeyChars As String = "BCDFGHJKMPQRTVWXY2346789"
+        Dim ProductKey As String = ""
+        Dim Current As Integer
+        Dim IsWindows8 As Integer = (DigitalProductId(66) \ 8) And 1
+
+        DigitalProductId(66) = DigitalProductId(66) And &HF7
+
+        For i As Integer = 24 To 0 Step -1
+            Current = 0
+            For j As Integer = 14 To 0 Step -1
+                Current = Current * 256 + DigitalProductId(j + 52)
+                DigitalProductId(j + 52) = Current \ 24
+                Current = Current Mod 24
+            Next
+            ProductKey = KeyChars(Current) & ProductKey
+        Next
+
+        ' The last digit worked out is the first of the key; it places the N.
+        If IsWindows8 = 1 Then ProductKey = ProductKey.Substring(1, Current) & "N" & ProductKey.Substring(Current + 1)
+
+        Return ProductKey.Substring(0, 5) & "-" & ProductKey.Substring(5, 5) & "-" & ProductKey.Substring(10, 5) & "-" & ProductKey.Substring(15, 5) & "-" & ProductKey.Substring(20, 5)
+
+    End Function
 End Module
