@@ -5,6 +5,8 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src/ObreLia.vbproj -nologo -v quiet
 export MONO_IOMAP=all
+# Windows gives every program its computer name in COMPUTERNAME; here it is this machine's.
+export COMPUTERNAME="${COMPUTERNAME:-$(uname -n)}"
 # The sample machine (stubs/sample-machine): its WMI repository for the WMI stand-in, and its
 # registry for Mono (HKEY_LOCAL_MACHINE and HKEY_CLASSES_ROOT).
 export WMI_REPOSITORY="$PWD/stubs/sample-machine/wmi.xml"

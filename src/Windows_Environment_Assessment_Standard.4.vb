@@ -719,9 +719,8 @@ Partial Public Class Windows_Environment_Assessment_Standard
         lstStoragePhysicalInformation.Groups.Clear()
         dtaStoragePhysicalInformation.Rows.Clear()
         dtaStoragePhysicalInformation.Columns.Clear()
-        ' Document is Nothing until the browser has loaded a page, so this needs a loaded document
-        ' with a body.
-        webStoragePhysicalInformation.Document.Body.InnerHtml = ""
+        ' Document is Nothing until the browser has loaded a page; there is no chart to clear then.
+        If webStoragePhysicalInformation.Document IsNot Nothing Then webStoragePhysicalInformation.Document.Body.InnerHtml = ""
         lblStoragePhysicalInformationCount.Text = "0"
     End Sub
 

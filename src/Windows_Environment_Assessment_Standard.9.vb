@@ -665,7 +665,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
         If ForceFrench = True Then strDeterminedLanguage = "fr-fr"
         If ForcePortuguese = True Then strDeterminedLanguage = "pt-br"
 
-        strRegistryBitness32Bit = CStr(Registry.GetValue("HKEY_Local_machine\SOFTWARE\Wow6432Node\Microsoft\Office\15.0\Outlook", "Bitness", ""))
+        strRegistryBitness32Bit = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\Office\15.0\Outlook", "Bitness", ""))
         strRegistryBitness64Bit = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Office\15.0\ClickToRun\REGISTRY\MACHINE\Software\Microsoft\Office\15.0\Outlook", "Bitness", ""))
 
         ' Ends with strRegistryBitness32Bit holding the Wow6432Node value. The ClickToRun value is
@@ -682,10 +682,10 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
         If strRegistryBitness32Bit <> "" Then
 
-            Office2013VersionInstalled = CStr(Registry.GetValue("HKEY_Local_machine\SOFTWARE\Microsoft\Office\15.0\ClickToRun\REGISTRY\MACHINE\Software\Wow6432Node\Microsoft\Office\15.0\Common\ProductVersion\", "LastProduct", ""))
+            Office2013VersionInstalled = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Office\15.0\ClickToRun\REGISTRY\MACHINE\Software\Wow6432Node\Microsoft\Office\15.0\Common\ProductVersion\", "LastProduct", ""))
 
 
-            strRegistryBitnessUnknown = CStr(Registry.GetValue("HKEY_Local_machine\SOFTWARE\Wow6432Node\Microsoft\Office\15.0\Common\ProductVersion\", "LastProduct", ""))
+            strRegistryBitnessUnknown = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\Office\15.0\Common\ProductVersion\", "LastProduct", ""))
 
             ' Same fallback: the ClickToRun version is kept, and the Wow6432Node one is used only
             ' when it is empty.
@@ -718,9 +718,9 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
         End If
 
-        strRegistryBitness32Bit = CStr(Registry.GetValue("HKEY_Local_machine\SOFTWARE\Wow6432Node\Microsoft\Office\16.0\Outlook", "Bitness", ""))
+        strRegistryBitness32Bit = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\Office\16.0\Outlook", "Bitness", ""))
         strRegistryBitness64Bit = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Office\16.0\ClickToRun\REGISTRY\MACHINE\Software\Microsoft\Office\16.0\Outlook", "Bitness", ""))
-        strRegistryBitness32Bit2 = CStr(Registry.GetValue("HKEY_Local_machine\SOFTWARE\Microsoft\Office\16.0\Outlook", "Bitness", ""))
+        strRegistryBitness32Bit2 = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Office\16.0\Outlook", "Bitness", ""))
 
         ' Later checks override earlier ones. The native 16.0 Outlook key wins over ClickToRun,
         ' which wins over the Wow6432Node key.
@@ -740,7 +740,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
         ' bitness flags set there.
         If strFinalRegistryBitness <> "" Then
 
-            Office2016VersionInstalled = CStr(Registry.GetValue("HKEY_Local_machine\SOFTWARE\Microsoft\Office\ClickToRun\REGISTRY\MACHINE\Software\Wow6432Node\Microsoft\Office\16.0\Common\ProductVersion\", "LastProduct", ""))
+            Office2016VersionInstalled = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Office\ClickToRun\REGISTRY\MACHINE\Software\Wow6432Node\Microsoft\Office\16.0\Common\ProductVersion\", "LastProduct", ""))
             If Office2016VersionInstalled <> "" Then
                 ' Unlike the 15.0 string, the language is upper-cased here, giving for example
                 ' "EN-US".

@@ -6,6 +6,11 @@ Imports ObreLia.My.Resources
 ''' the Help button's name and then shows frmHelp (modal there; shown non-modally here).
 ''' </summary>
 Public Class HelpWindowTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseProgram()
+    End Sub
 
     Private Shared Function OpenHelpFromButton(intButtonNumber As Integer) As ObreLia.frmHelp
         MyProject.Forms.Windows_Environment_Assessment_Standard.intHelpItem = intButtonNumber
