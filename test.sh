@@ -8,5 +8,9 @@ export MONO_IOMAP=all
 MONO_REGISTRY_PATH="$(mktemp -d)"
 export MONO_REGISTRY_PATH
 trap 'rm -rf "$MONO_REGISTRY_PATH"' EXIT
-xvfb-run -a mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-    tests/bin/Debug/net48/ObreLia.Tests.dll "$@"
+RUNNER="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+# A home of its own too: Mono keeps HKEY_CURRENT_USER in ~/.mono/registry, and the program's
+# logging folder is under ~/.local/share.
+HOME="$MONO_REGISTRY_PATH/home"
+mkdir -p "$HOME"
+xvfb-run -a mono "$RUNNER" tests/bin/Debug/net48/ObreLia.Tests.dll "$@"
