@@ -15,6 +15,8 @@ export MONO_REGISTRY_PATH="$PWD/stubs/sample-machine/registry"
 # never replacing a key already there (cp -n).
 mkdir -p "$HOME/.mono/registry"
 cp -rn stubs/sample-machine/registry/CurrentUser "$HOME/.mono/registry/"
+# The Windows tools the Tools menu starts: their stand-in (stubs/windows-tools), found on PATH.
+export PATH="$PWD/stubs/windows-tools:$PATH"
 if [ -n "${DISPLAY:-}" ]; then
     exec mono src/bin/Debug/net48/ObreLia.exe
 else

@@ -8,6 +8,8 @@ export MONO_IOMAP=all
 MONO_REGISTRY_PATH="$(mktemp -d)"
 export MONO_REGISTRY_PATH
 trap 'rm -rf "$MONO_REGISTRY_PATH"' EXIT
+# The stand-in of the Windows tools the Tools menu starts (stubs/windows-tools), found on PATH.
+export PATH="$PWD/stubs/windows-tools:$PATH"
 RUNNER="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 # A home of its own too: Mono keeps HKEY_CURRENT_USER in ~/.mono/registry, and the program's
 # logging folder is under ~/.local/share.

@@ -187,6 +187,12 @@ GetVideoInformationToLog_Error:
 
     End Sub
 
+    Private Sub LegacyHardware_Click(sender As Object, e As EventArgs) Handles mnuToolsLegacyHardware.Click
+
+        RunLegacyHardware()
+
+    End Sub
+
     Private Sub lblBiosVersion_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lblBiosVersion.LinkClicked
 
         tabCtlInformation.SelectTab(tabBIOSInformation)

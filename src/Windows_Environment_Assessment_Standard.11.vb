@@ -408,6 +408,22 @@ ErrorHandler:
         System.Diagnostics.Process.Start(My.Resources.Branding_Resources.Branding_Website_Link)
     End Sub
 
+    Private Sub mnuInformationTabsApplicationsProcessesServicesRunningProcesses_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsApplicationsProcessesServicesRunningProcesses.Click
+        tabCtlInformation.SelectTab(tabRunningProcesses)
+    End Sub
+
+    Private Sub mnuInformationTabsApplicationsProcessesServicesServicesInformation_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsApplicationsProcessesServicesServicesInformation.Click
+        tabCtlInformation.SelectTab(tabServicesInformation)
+    End Sub
+
+    Private Sub mnuInformationTabsApplicationsProcessesServicesStartupCommands_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsApplicationsProcessesServicesStartupCommands.Click
+        tabCtlInformation.SelectTab(tabStartupCommands)
+    End Sub
+
+    Private Sub mnuInformationTabsDashboard_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsDashboard.Click
+        tabCtlInformation.SelectTab(tabDashboard)
+    End Sub
+
     Private Sub mnuInformationTabsEnvironmentalSettingsFileAssociations_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsEnvironmentalSettingsFileAssociations.Click
         tabCtlInformation.SelectTab(tabFileAssociations)
     End Sub
@@ -424,6 +440,14 @@ ErrorHandler:
         tabCtlInformation.SelectTab(tabCPUInformation)
     End Sub
 
+    Private Sub mnuInformationTabsHardwareDriversMicrosoft_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsHardwareDriversMicrosoft.Click
+        tabCtlInformation.SelectTab(tabDriversMicrosoft)
+    End Sub
+
+    Private Sub mnuInformationTabsHardwareDriversOEM_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsHardwareDriversOEM.Click
+        tabCtlInformation.SelectTab(tabDriversOEM)
+    End Sub
+
     Private Sub mnuInformationTabsHardwareMultimediaCodecsInformationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsHardwareMultimediaCodecsInformationToolStripMenuItem.Click
         tabCtlInformation.SelectTab(tabMultimediaCodecsInformation)
     End Sub
@@ -438,6 +462,34 @@ ErrorHandler:
 
     Private Sub mnuInformationTabsHardwareVideoInformation_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsHardwareVideoInformation.Click
         tabCtlInformation.SelectTab(tabVideoInformation)
+    End Sub
+
+    Private Sub mnuInformationTabsNetworkStorageShares_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsNetworkStorageShares.Click
+        tabCtlInformation.SelectTab(tabStorageShares)
+    End Sub
+
+    Private Sub mnuInformationTabsShowAssessmentReport_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsShowAssessmentReport.Click
+        tabCtlInformation.SelectTab(tabShowAssessmentReport)
+    End Sub
+
+    Private Sub mnuInformationTabsStorageCDDVDInformation_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsStorageCDDVDInformation.Click
+        tabCtlInformation.SelectTab(tabCDDVDInformation)
+    End Sub
+
+    Private Sub mnuInformationTabsStorageStorageInformation_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsStorageStorageInformation.Click
+        tabCtlInformation.SelectTab(tabStorageInformation)
+    End Sub
+
+    Private Sub mnuInformationTabsStorageStorageLogicalToPhysicalMapping_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsStorageStorageLogicalToPhysicalMapping.Click
+        tabCtlInformation.SelectTab(tabStorageLogicalToPhysicalMapping)
+    End Sub
+
+    Private Sub mnuInformationTabsStorageStoragePhysicalInformation_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsStorageStoragePhysicalInformation.Click
+        tabCtlInformation.SelectTab(tabStoragePhysicalInformation)
+    End Sub
+
+    Private Sub mnuInformationTabsSystemInformation_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsSystemInformation.Click
+        tabCtlInformation.SelectTab(tabSystemInformation)
     End Sub
 
     Private Sub mnuOptionsChooseAlternateLoggingPath_Click(sender As Object, e As EventArgs) Handles mnuOptionsChooseAlternateLoggingPath.Click
@@ -553,7 +605,7 @@ ErrorHandler:
         RunPowerSettings()
     End Sub
 
-    Private Sub Preferences_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOptionsPreferences.Click
+    Private Sub Preferences_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOptionsPreferences.Click, btnReliabilityRecordsPreferences.Click, btnRunningProcessesPreferences.Click, btnInstalledApplicationsPreferences.Click, btnEventErrorLogsPreferences.Click, btnStartupCommandsPreferences.Click, btnEnvironmentalVariablesSystemPreferences.Click, btnEnvironmentalVariablesUserPreferences.Click, btnStorageSharesPreferences.Click, btnPrinterSharesPreferences.Click, btnAudioDevicesPreferences.Click, btnDriversMicrosoftPreferences.Click, btnDriversOEMPreferences.Click, btnNetworkAdaptersPreferences.Click, btnIPV4NetworkTablesPreferences.Click, btnMemoryInformationPreferences.Click, btnCDDVDInformationPreferences.Click, btnStorageLogicalToPhysicalMappingPreferences.Click, btnStoragePhysicalInformationPreferences.Click, btnPrinterInformationPreferences.Click, btnPrinterDriversPreferences.Click, btnPrintJobsInformationPreferences.Click, btnStorageInformationPreferences.Click, btnPreferencesServicesInformation.Click, btnPreferencesFileAssociations.Click, btnPreferencesSpecialFolders.Click, btnPreferencesUSBHubInformation.Click, btnPreferencesUSBControllerInformation.Click, btnPreferencesMultimediaCodecsInformation.Click, btnPreferencesVideoInformation.Click, btnPreferencesBiosInformation.Click, btnPreferencesCPUInformation.Click
         frmpreferences.ShowDialog()
     End Sub
 

@@ -12,6 +12,13 @@ Partial Public Class Windows_Environment_Assessment_Standard
 #Region "Controls"
 
     ''' <summary>
+    ''' Shows in lblCurrentLine the line of the report the caret is on, counted from 1.
+    ''' </summary>
+    Private Sub rtbShowResults_Click(sender As Object, e As EventArgs) Handles rtbShowResults.Click, rtbShowResults.TextChanged
+        lblCurrentLine.Text = "Current Line: " & (rtbShowResults.GetLineFromCharIndex(rtbShowResults.SelectionStart) + 1)
+    End Sub
+
+    ''' <summary>
     ''' This runs on every tick of TimerBackgroundTasks and keeps the menus, buttons and labels in
     ''' step with the current state. Because of On Error Resume Next, a failing statement is skipped
     ''' and the rest of the tick still runs. Every enable flag below is set again from live state on
@@ -425,31 +432,31 @@ Partial Public Class Windows_Environment_Assessment_Standard
         RunBitLockerEncryption()
     End Sub
 
-    Private Sub ToolStripButtonComputerManagement_Click(sender As Object, e As EventArgs) Handles ToolStripButtonComputerManagement.Click
+    Private Sub ToolStripButtonComputerManagement_Click(sender As Object, e As EventArgs) Handles ToolStripButtonComputerManagement.Click, mnuToolsManagementToolsComputerManagement.Click
         RunManageComputer()
     End Sub
 
-    Private Sub ToolStripButtonCredentialManager_Click(sender As Object, e As EventArgs) Handles ToolStripButtonCredentialManager.Click
+    Private Sub ToolStripButtonCredentialManager_Click(sender As Object, e As EventArgs) Handles ToolStripButtonCredentialManager.Click, mnuToolsControlPanelCredentialManager.Click
         RunCredentialManger()
     End Sub
 
-    Private Sub ToolStripButtonDefaultPrograms_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDefaultPrograms.Click
+    Private Sub ToolStripButtonDefaultPrograms_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDefaultPrograms.Click, mnuToolsControlPanelDefaultPrograms.Click
         RunDefaultPrograms()
     End Sub
 
-    Private Sub ToolStripButtonDefrag_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDefrag.Click
+    Private Sub ToolStripButtonDefrag_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDefrag.Click, mnuToolsApplicationsDefrag.Click
         RunDefrag()
     End Sub
 
-    Private Sub ToolStripButtonDeviceManager_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDeviceManager.Click
+    Private Sub ToolStripButtonDeviceManager_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDeviceManager.Click, mnuToolsControlPanelDeviceManager.Click
         RunDeviceManager()
     End Sub
 
-    Private Sub ToolStripButtonDiskManagement_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDiskManagement.Click
+    Private Sub ToolStripButtonDiskManagement_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDiskManagement.Click, mnuToolsManagementToolsDiskManagement.Click
         RunDiskManagement()
     End Sub
 
-    Private Sub ToolStripButtonEaseofAccessCenter_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEaseofAccessCenter.Click
+    Private Sub ToolStripButtonEaseofAccessCenter_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEaseofAccessCenter.Click, mnuToolsControlPanelEaseOfAccessCenter.Click
         RunEaseofAccessCenter()
     End Sub
 
@@ -517,27 +524,27 @@ Partial Public Class Windows_Environment_Assessment_Standard
         RunResourceMonitor()
     End Sub
 
-    Private Sub ToolStripButtonServicesManagement_Click(sender As Object, e As EventArgs) Handles ToolStripButtonServicesManagement.Click
+    Private Sub ToolStripButtonServicesManagement_Click(sender As Object, e As EventArgs) Handles ToolStripButtonServicesManagement.Click, mnuToolsManagementToolsServicesManagement.Click
         RunServicesManagement()
     End Sub
 
-    Private Sub ToolStripButtonSnippingTool_Click(sender As Object, e As EventArgs) Handles ToolStripButtonSnippingTool.Click
+    Private Sub ToolStripButtonSnippingTool_Click(sender As Object, e As EventArgs) Handles ToolStripButtonSnippingTool.Click, mnuToolsApplicationsSnippingTool.Click
         RunSnippingTool()
     End Sub
 
-    Private Sub ToolStripButtonSoundSettings_Click(sender As Object, e As EventArgs) Handles ToolStripButtonSoundSettings.Click
+    Private Sub ToolStripButtonSoundSettings_Click(sender As Object, e As EventArgs) Handles ToolStripButtonSoundSettings.Click, mnuToolsControlPanelSoundSettings.Click
         RunSoundSettings()
     End Sub
 
-    Private Sub ToolStripButtonStorageSpaces_Click(sender As Object, e As EventArgs) Handles ToolStripButtonStorageSpaces.Click
+    Private Sub ToolStripButtonStorageSpaces_Click(sender As Object, e As EventArgs) Handles ToolStripButtonStorageSpaces.Click, mnuToolsControlPanelStorageSpaces.Click
         RunStorageSpace()
     End Sub
 
-    Private Sub ToolStripButtonSystemProperties_Click(sender As Object, e As EventArgs) Handles ToolStripButtonSystemProperties.Click
+    Private Sub ToolStripButtonSystemProperties_Click(sender As Object, e As EventArgs) Handles ToolStripButtonSystemProperties.Click, mnuToolsControlPanelSystemProperties.Click
         RunSystemProperties()
     End Sub
 
-    Private Sub ToolStripButtonTaskManager_Click(sender As Object, e As EventArgs) Handles ToolStripButtonTaskManager.Click
+    Private Sub ToolStripButtonTaskManager_Click(sender As Object, e As EventArgs) Handles ToolStripButtonTaskManager.Click, mnuToolsApplicationsTaskManage.Click
         RunTaskManager()
     End Sub
 
@@ -545,15 +552,15 @@ Partial Public Class Windows_Environment_Assessment_Standard
         RunTroubleshooting()
     End Sub
 
-    Private Sub ToolStripButtonUserAccounts_Click(sender As Object, e As EventArgs) Handles ToolStripButtonUserAccounts.Click
+    Private Sub ToolStripButtonUserAccounts_Click(sender As Object, e As EventArgs) Handles ToolStripButtonUserAccounts.Click, mnuToolsControlPanelUserAccounts.Click
         RunUserAccounts()
     End Sub
 
-    Private Sub ToolStripButtonWindowsFirewall_Click(sender As Object, e As EventArgs) Handles ToolStripButtonWindowsFirewall.Click
+    Private Sub ToolStripButtonWindowsFirewall_Click(sender As Object, e As EventArgs) Handles ToolStripButtonWindowsFirewall.Click, mnuToolsControlPanelWindowsFirewall.Click
         RunWindowsFirewall()
     End Sub
 
-    Private Sub ToolStripCMD_Click(sender As Object, e As EventArgs) Handles ToolStripCMD.Click
+    Private Sub ToolStripCMD_Click(sender As Object, e As EventArgs) Handles ToolStripCMD.Click, mnuToolsApplicationsCommandPromptCMD.Click
         RunCommandPrompt()
     End Sub
 

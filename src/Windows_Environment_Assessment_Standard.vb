@@ -24,6 +24,9 @@ Partial Public Class Windows_Environment_Assessment_Standard
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
             If disposing AndAlso components IsNot Nothing Then
+                ' Mono's NotifyIcon does not join the components container: left to its finalizer,
+                ' it leaves the tray after Mono has closed the display and the exit fails.
+                NotifyIcon.Dispose()
                 components.Dispose()
             End If
         Finally

@@ -56,6 +56,10 @@ Module modRunExternalApplications
         RunProgram("control.exe", "/name Microsoft.InternetOptions")
     End Sub
 
+    Public Sub RunLegacyHardware()
+        RunProgram("hdwwiz.exe")
+    End Sub
+
     Public Sub RunMailSettings()
         RunProgram("control.exe", "mlcfg32.cpl")
     End Sub

@@ -1,0 +1,70 @@
+Imports ObreLia.My
+
+''' <summary>
+''' The Tools menu and toolbar (what they start is read from the log of the Windows tools'
+''' stand-in, stubs/windows-tools), the Information Tabs menu, the tabs' Preferences buttons and
+''' the report's current line.
+''' </summary>
+Public Class ToolsAndMenusTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseProgram()
+    End Sub
+
+    <Fact>
+    Public Sub ToolsMenuItemAndItsToolbarButtonStartTheirTool()
+        Dim main = StartProgram("")
+        Dim strLog As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("WINDOWS_TOOLS_LOG", strLog)
+
+        main.mnuToolsControlPanelDeviceManager.PerformClick()
+        main.ToolStripButtonDeviceManager.PerformClick()
+
+        Dim Started As Date = Now
+        Do While File.ReadAllLines(strLog).Length < 2 And Now < Started.AddSeconds(10)
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Equal({"mmc.exe devmgmt.msc", "mmc.exe devmgmt.msc"}, File.ReadAllLines(strLog))
+    End Sub
+
+    <Fact>
+    Public Sub InformationTabsItemOpensItsTab()
+        Dim main = StartProgram("")
+
+        main.mnuInformationTabsHardwareDriversOEM.PerformClick()
+
+        Assert.Same(main.tabDriversOEM, main.tabCtlInformation.SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub TabsPreferencesButtonOpensThePreferences()
+        Dim main = StartProgram("")
+        main.tabCtlInformation.SelectTab(main.tabCPUInformation)
+        Dim blnShownModal As Boolean
+        ' The preferences are modal: a timer of this thread, ticking inside the dialog, reads and
+        ' closes it.
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    closer.Stop()
+                                    blnShownModal = MyProject.Forms.frmpreferences.Visible And MyProject.Forms.frmpreferences.Modal
+                                    MyProject.Forms.frmpreferences.Close()
+                                End Sub
+        closer.Start()
+
+        main.btnPreferencesCPUInformation.PerformClick()
+
+        Assert.True(blnShownModal)
+    End Sub
+
+    <Fact>
+    Public Sub ClickInTheReportShowsItsLine()
+        Dim main = StartProgram("")
+        main.rtbShowResults.Text = "Beginning Of Log" & vbLf & "Computer Name: TESTPC" & vbLf & "End Of Log"
+
+        main.rtbShowResults.SelectionStart = main.rtbShowResults.Text.IndexOf("End")
+        ClickOn(main.rtbShowResults)
+
+        Assert.Equal("Current Line: 3", main.lblCurrentLine.Text)
+    End Sub
+End Class
