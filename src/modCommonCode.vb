@@ -12,7 +12,8 @@ Public Module modCommonCode
     Public blnAudioDevicesCancelFlag As Boolean = False
     Public blnBiosSmBiosPresent As Boolean
     ''' <summary>
-    ''' Shared cancel request; ManagementInfoToListView resets it to False once it has acted on it.
+    ''' Shared cancel request; ManagementInfoToListView clears it before a fill (a collector with a
+    ''' loop of its own leaves it set) and resets it to False once it has acted on it.
     ''' </summary>
     Public blnCancel As Boolean
     Public blnCDDVDInformationCancelFlag As Boolean = False
@@ -433,6 +434,7 @@ converterror:
         End If
 
         Dim MgmtClass As New ManagementObjectSearcher(Query)
+        blnCancel = False
 
         Try
 
