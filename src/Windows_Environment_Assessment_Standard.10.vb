@@ -236,16 +236,17 @@ GetVideoInformationToLog_Error:
     End Sub
 
     ''' <summary>
-    ''' Writes each immediate subfolder of c:\Program Files to the console, one per line.
+    ''' Writes the report's user profiles section: each immediate subfolder of C:\Users, one per line.
     ''' </summary>
     Private Sub LogUserProfileFolderProfiles()
 
+        WriteLogSectionHeader("Windows Profiles Present On Computer under C:\Users")
         ' GetDirectories lists only the top level and throws if the folder is missing or cannot be
         ' read; nothing here catches that.
-        Dim directories As String() = Directory.GetDirectories("c:\Program Files")
+        Dim directories As String() = Directory.GetDirectories("C:\Users")
 
         For Each strDirectory As String In directories
-            Console.WriteLine(strDirectory)
+            WriteToLog(strDirectory)
         Next
     End Sub
 

@@ -455,6 +455,10 @@ ErrorHandler:
         End If
     End Sub
 
+    Private Sub mnuOptionsOpenLoggingFolderInExplorer_Click(sender As Object, e As EventArgs) Handles mnuOptionsOpenLoggingFolderInExplorer.Click
+        RunExplorer(LoggingPathInUse)
+    End Sub
+
     Private Sub mnuOptionsResetLoggingPathToDefault_Click(sender As Object, e As EventArgs) Handles mnuOptionsResetLoggingPathToDefault.Click
         CustomLoggingFilePath = False
         UserSelectedLoggingPath = ""

@@ -595,11 +595,12 @@ Partial Public Class Windows_Environment_Assessment_Standard
         strSearchFor = txtSearchForText.Text
 
         ' RichTextBoxFinds.MatchCase is never set, so both branches search without regard to case.
-        ' Only the whole-word flag differs between them.
+        ' Only the whole-word flag differs between them. Mono's Find does not select the match, so
+        ' Select does; -1 (not found) makes Select fail, and the selection stays.
         If chkSearchWholeWords.Checked = True Then
-            rtbShowResults.Find(strSearchFor, intStartAt, RichTextBoxFinds.WholeWord)
+            rtbShowResults.Select(rtbShowResults.Find(strSearchFor, intStartAt, RichTextBoxFinds.WholeWord), strSearchFor.Length)
         Else
-            rtbShowResults.Find(strSearchFor, intStartAt, RichTextBoxFinds.None)
+            rtbShowResults.Select(rtbShowResults.Find(strSearchFor, intStartAt, RichTextBoxFinds.None), strSearchFor.Length)
         End If
 
         ' Emptying the search box while starting at the top is checked puts the caret back at the

@@ -178,15 +178,17 @@ DisplayResultsError:
 
     Private Sub Btnfindnext_Click(sender As Object, e As EventArgs) Handles btnfindnext.Click
         ' Starting one past the current selection skips the match already selected, so repeated
-        ' clicks walk forward through the report. Find selects the next match itself; when there
-        ' is none it returns -1 and the selection stays where it was.
+        ' clicks walk forward through the report. Mono's Find does not select the match, so
+        ' Select does; when there is none Find returns -1, Select fails and is skipped, and the
+        ' selection stays where it was.
+        On Error Resume Next
         Dim intStartPosition As Integer = Int(rtbShowResults.SelectionStart + 1)
         Dim strStringToSearch As String = txtSearchForText.Text
 
         If chkSearchWholeWords.Checked = True Then
-            rtbShowResults.Find(strStringToSearch.ToString, intStartPosition, RichTextBoxFinds.WholeWord)
+            rtbShowResults.Select(rtbShowResults.Find(strStringToSearch.ToString, intStartPosition, RichTextBoxFinds.WholeWord), strStringToSearch.Length)
         Else
-            rtbShowResults.Find(strStringToSearch.ToString, intStartPosition, RichTextBoxFinds.None)
+            rtbShowResults.Select(rtbShowResults.Find(strStringToSearch.ToString, intStartPosition, RichTextBoxFinds.None), strStringToSearch.Length)
         End If
     End Sub
 

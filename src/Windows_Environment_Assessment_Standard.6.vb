@@ -998,4 +998,93 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
     End Sub
 
+    ''' <summary>
+    ''' Gathers every tab again: after the start's complete pass, with the preferences' startup-only
+    ''' box checked, GetComputerSystemInformation runs every section.
+    ''' </summary>
+    Private Sub BtnRefreshTabs_Click(sender As Object, e As EventArgs) Handles btnRefreshTabs.Click, mnuActionsRefreshTabs.Click
+        ' GetComputerSystemInformation adds the processor line to the label's text.
+        lblProcessor.Text = ""
+        Call GetComputerSystemInformation()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the assessment report into LoggingPathInUse, under a name Open Results File lists, with
+    ''' every section the Search Report menu looks for, then shows it. Shared by the button, the
+    ''' Actions menu and the tray menu.
+    ''' </summary>
+    Private Sub BtnRunAssessment_Click(sender As Object, e As EventArgs) Handles btnRunAssessment.Click, mnuActionsRunAssessment.Click, mnuContextMenuRunAssessment.Click
+        ' A failing step is skipped and the next one runs, as in GetComputerSystemInformation.
+        On Error GoTo RunAssessmentError
+
+        ' Each collector writes its section when called with True; Sections holds their status lines.
+        Dim Collectors() As Action(Of Boolean) = {
+            AddressOf GetStartUpCommandsToLog, AddressOf GetEnvironmentVariablesInformationSystem,
+            AddressOf GetEnvironmentVariablesInformationUser, AddressOf GetFileAssociationsToLog,
+            AddressOf GetSpecialFoldersToLog, AddressOf GetCPUInformationToLog, AddressOf GetBIOSInformationToLog,
+            AddressOf GetVideoInformationToLog, AddressOf GetMultimediaCodecsInformationToLog,
+            AddressOf GetAudioDevicesToLog, AddressOf GetMemoryPhysicalInformationToLog,
+            AddressOf GetUSBControllerInformationToLog, AddressOf GetUSBHubInformationToLog,
+            AddressOf GetDriversToLogMicrosoft, AddressOf GetDriversOEMToLog,
+            AddressOf GetNetworkAdapterConfigurationToLog, AddressOf GetIP4RouteTableToLog,
+            AddressOf GetLocalShareInformationStorage, AddressOf GetLocalShareInformationPrinter,
+            AddressOf GetRunningProcessesToLog, AddressOf GetServicesInformationToLog,
+            AddressOf OutPutInstalledAppsToLogs, AddressOf GetEventErrorInformationToLog,
+            AddressOf GetReliabilityRecordsInformationToLog, AddressOf GetCDDVDInformationToLog,
+            AddressOf GetStorageInformationToLog, AddressOf GetStorageLogicalToPhysicalMappingInformationToLog,
+            AddressOf GetStoragePhysicalInformationToLog, AddressOf GetPrinterInformationToLog,
+            AddressOf GetPrinterDriversInformationToLog, AddressOf GetPrintJobsInformationToLog}
+        Dim Sections() As String = {
+            "Startup Commands Information", "Environment Variables Information (System)",
+            "Environment Variables Information (User)", "File Associations Information", "Special Folders Information",
+            "CPU Information", "BIOS Information", "Video Information", "Multimedia Codecs Information",
+            "Audio Devices Information", "Physical Memory Information", "USB Controller Information",
+            "USB Hub Information", "Drivers (Microsoft) Information", "Drivers (OEM) Information",
+            "Network Adapter Configuration Information", "IP V4 Route Table Information", "Folder Share Information",
+            "Printer Share Information", "Running Processes Information", "Services Information",
+            "Installed Applications Information", "Event Error Information", "Reliability Records Information",
+            "CD / DVD Information", "Storage Information", "Storage Logical To Physical Mapping Information",
+            "Storage Physical Information", "Printer Information", "Printer Drivers Information",
+            "Print Jobs Information"}
+
+        UpdateProcessIsRunning = True
+        btnRunAssessment.Enabled = False
+        tabCtlInformation.SelectTab(tabApplicationStatus)
+        lblApplicationStatus.Text = "Running Assessment. . . . ." & vbNewLine & "System Information" & vbNewLine
+        picProcessing.Enabled = True
+        pgProgress.Value = 0
+
+        LoggingFileName = IO.Path.Combine(LoggingPathInUse, "[" & strCompanyBranding & "_WEA]" & My.Computer.Name & "_" & Date.Now.ToString("yyyy-MM-dd_HH-mm-ss") & ".txt")
+        Call CreateLogThisSession()
+
+        If CreateLogFileSuccess = False Then
+            MsgBox("Unable to write the assessment report in '" & LoggingPathInUse & "'.", MsgBoxStyle.Information, "Assessment Report Error:")
+        Else
+            Call WriteSystemInformationToLog()
+            ' Gathers the list that OutPutInstalledAppsToLogs writes.
+            Call GetInstalledAppsToLog()
+
+            For intProgress As Integer = 0 To Collectors.Length - 1
+                lblApplicationStatus.Text = lblApplicationStatus.Text & Sections(intProgress) & vbNewLine
+                Collectors(intProgress)(True)
+                pgProgress.Value = CInt((intProgress + 1) / Collectors.Length * 100)
+            Next
+
+            Call LogUserProfileFolderProfiles()
+            Call CloseOutLogThisSession()
+
+            btnDisplayResults.Enabled = True
+            Call BtnDisplayResults_Click(Nothing, Nothing)
+        End If
+
+        lblApplicationStatus.Text = ""
+        picProcessing.Enabled = False
+        btnRunAssessment.Enabled = True
+        UpdateProcessIsRunning = False
+        Exit Sub
+
+RunAssessmentError:
+        Resume Next
+    End Sub
+
 End Class

@@ -1266,7 +1266,9 @@ ReturnLogWriteError:
     ''' </summary>
     Public Function GetOSProductKey() As String
 
-        Dim DigitalProductId() As Byte = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "DigitalProductId", Nothing)
+        ' A copy: the decoding below overwrites the bytes, and Mono's registry hands out the very
+        ' array it keeps, so a second call would decode the overwritten bytes.
+        Dim DigitalProductId() As Byte = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "DigitalProductId", Nothing).Clone()
         Dim KeyChars As String = "BCDFGHJKMPQRTVWXY2346789"
         Dim ProductKey As String = ""
         Dim Current As Integer

@@ -48,8 +48,8 @@ Module modRunExternalApplications
         RunProgram("control.exe", "/name Microsoft.EaseOfAccessCenter")
     End Sub
 
-    Public Sub RunExplorer()
-        RunProgram("explorer.exe")
+    Public Sub RunExplorer(Optional FolderPath As String = "")
+        RunProgram("explorer.exe", FolderPath)
     End Sub
 
     Public Sub RunInternetSettings()

@@ -108,13 +108,13 @@ Module modSearchReportRoutine
                 End Select
             End If
 
-            ' Each Find(String) call searches the whole text from the start. Selecting the end
-            ' marker first moves the selection to the bottom of the report before the chosen
-            ' heading is selected. A heading that is not found returns -1 without selecting it.
-            ' Errors from either call are ignored.
+            ' Find(String) searches the whole text from the start; Mono's Find does not select
+            ' what it finds, so Select does. Selecting the bottom of the report first shows the
+            ' chosen heading at the top of the view. A heading that is not found gives -1, which
+            ' Select rejects, and the selection stays at the bottom. Errors are ignored.
             Try
-                .rtbShowResults.Find("* * * * * * * * * * End Of Log * * * * * * * * * *")
-                .rtbShowResults.Find(.txtSearchForText.Text)
+                .rtbShowResults.Select(.rtbShowResults.TextLength, 0)
+                .rtbShowResults.Select(.rtbShowResults.Find(.txtSearchForText.Text), .txtSearchForText.Text.Length)
             Catch ex As Exception
 
             End Try
