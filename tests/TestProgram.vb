@@ -51,9 +51,6 @@ Friend Module TestProgram
 
     ''' <summary>Closes the main window, so the next test starts a new one.</summary>
     Friend Sub CloseProgram()
-        ' Under Mono a tray icon still showing a balloon tip when it is disposed fails to go, and
-        ' its finalizer later breaks the end of the run: the balloon goes first.
-        MyProject.Forms.Windows_Environment_Assessment_Standard.NotifyIcon.Visible = False
         MyProject.Forms.Windows_Environment_Assessment_Standard.Close()
         MyProject.Forms.Windows_Environment_Assessment_Standard = Nothing
         Application.DoEvents()
