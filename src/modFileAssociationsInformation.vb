@@ -306,9 +306,6 @@ Module modFileAssociationsInformation
 
         'Set the Refresh Flags to false so the population can occur again.
         blnFileAssociationsCancelFlag = False
-        ' Cancel raises the shared blnCancel too, which only ManagementInfoToListView consumes; left
-        ' raised, it would stop the next tab's Populate at its first row.
-        blnCancel = False
 
         Application.DoEvents()
 

@@ -176,9 +176,6 @@ Gotoend:
             .btnPopulateSpecialFolders.Enabled = True
         End With
         blnSpecialFoldersCancelFlag = False
-        ' Cancel raises the shared blnCancel too, which only ManagementInfoToListView consumes; left
-        ' raised, it would stop the next tab's Populate at its first row.
-        blnCancel = False
         Application.DoEvents()
     End Sub
 
