@@ -42,10 +42,6 @@ Public Class InformationTabsTests
         Return main
     End Function
 
-    Private Shared Function Headers(list As ListView) As String()
-        Return list.Groups.Cast(Of ListViewGroup).Select(Function(g) g.Header).ToArray()
-    End Function
-
     Private Shared Function Cell(grid As DataGridView, row As Integer, column As String) As String
         Return CStr(grid.Rows(row).Cells(column).Value)
     End Function
@@ -130,22 +126,6 @@ Public Class InformationTabsTests
         Dim Row = main.dtaSpecialFolders.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Referenced Folder").Value) = "Profile").Index
         Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), Cell(main.dtaSpecialFolders, Row, "Current Path"))
         Assert.Equal("%USERPROFILE%", Cell(main.dtaSpecialFolders, Row, "Legacy Default Path"))
-    End Sub
-
-    <Fact>
-    Public Sub SpecialFoldersCancelKeepsWhatWasGatheredAndLeavesTheNextPopulateWhole()
-        Dim main = StartProgram("")
-        UseMachine(Instance("Win32_StartupCommand", StartupCommand & " Name=Runner") & Instance("Win32_StartupCommand", StartupCommand & " Name=Other"))
-        main.tabCtlInformation.SelectTab(main.tabSpecialFolders)
-        ' The user clicks Cancel once two folders are listed.
-        AddHandler main.lblSpecialFoldersCount.TextChanged, Sub() If main.lblSpecialFoldersCount.Text = "2" Then ClickOn(main.btnCancelSpecialFolders)
-
-        main.btnPopulateSpecialFolders.PerformClick()
-        main.tabCtlInformation.SelectTab(main.tabStartupCommands)
-        main.btnPopulateStartupCommands.PerformClick()
-
-        Assert.Equal(2, main.dtaSpecialFolders.Rows.Count)
-        Assert.Equal({"1 - Runner", "2 - Other"}, Headers(main.lstStartupCommands))
     End Sub
 
     <Fact>

@@ -60,4 +60,9 @@ Friend Module TestProgram
     Friend Sub ClickOn(target As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
+
+    ''' <summary>The group headers of a list, in order: one group per object.</summary>
+    Friend Function Headers(list As ListView) As String()
+        Return list.Groups.Cast(Of ListViewGroup).Select(Function(g) g.Header).ToArray()
+    End Function
 End Module
