@@ -34,12 +34,13 @@ Friend Module TestProgram
 
     ''' <summary>
     ''' Starts the program on BaseMachine plus the given instances, with only the named sections
-    ''' checked in the preferences, and returns its main window once Form_Load is done.
+    ''' checked in the preferences (sections Nothing: as the preferences stand), and returns its main
+    ''' window once Form_Load is done.
     ''' </summary>
     Friend Function StartProgram(instances As String, ParamArray sections() As String) As ObreLia.Windows_Environment_Assessment_Standard
         UseMachine(BaseMachine & instances)
         For Each box As CheckBox In MyProject.Forms.frmpreferences.grpAutoPopulateOnStartUp.Controls
-            box.Checked = sections.Contains(box.Text)
+            If sections IsNot Nothing Then box.Checked = sections.Contains(box.Text)
         Next
         StartUpGetComputerSystemInformationScanComplete = False
         Dim main As ObreLia.Windows_Environment_Assessment_Standard = MyProject.Forms.Windows_Environment_Assessment_Standard
