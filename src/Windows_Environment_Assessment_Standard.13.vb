@@ -29,9 +29,9 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Dim FieldNames(100) As String
 
         DataGridDefault = DataGridDestination
-        ' Only rows are cleared. Columns are added on every call without removing those already
-        ' present.
+        ' Rows and columns are cleared, so a grid filled again holds one set of columns.
         DataGridDefault.Rows.Clear()
+        DataGridDefault.Columns.Clear()
         ' Layout stays suspended until ResumeLayout below, so the grid is not laid out again for
         ' every added row.
         DataGridDefault.SuspendLayout()

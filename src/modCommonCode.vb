@@ -408,6 +408,7 @@ converterror:
         With listView
 
             .Items.Clear()
+            .Groups.Clear()
             .Columns.Clear()
             .Columns.Add("Name", firstColumnHeaderWidth)
             .Columns.Add("Value", secondColumnHeaderWidth)

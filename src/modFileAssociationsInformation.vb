@@ -58,6 +58,7 @@ Module modFileAssociationsInformation
 
 
         mlv_MainListView.Items.Clear() 'Removes the previous entries.
+        mlv_MainListView.Groups.Clear() 'Removes the previous groups.
         mlv_MainListView.Columns.Clear() 'Removes the previous columns.
 
         mlv_MainListView.Columns.Add("Name", intItemCol1Width)

@@ -225,6 +225,7 @@ Module modInstalledApplications
             With .Items
                 .Clear()
             End With
+            .Groups.Clear()
             With .Columns
                 .Clear()
                 .Add("Name", ColumNameWidth)

@@ -101,6 +101,7 @@ GetStorageInformationToLog_Error:
         With Windows_Environment_Assessment_Standard
             With .lstStorageLogicalToPhysicalMapping
                 .Items.Clear()
+                .Groups.Clear()
                 .Columns.Clear()
                 ColumnSize0 = 200
                 ColumnSize1 = 2000
@@ -384,6 +385,7 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
         With Windows_Environment_Assessment_Standard
             With .lstStoragePhysicalInformation
                 .Items.Clear()
+                .Groups.Clear()
                 .Columns.Clear()
                 ColumnSize0 = 200
                 ColumnSize1 = 2000
