@@ -508,7 +508,8 @@ ErrorHandler:
     End Sub
 
     Private Sub mnuOptionsOpenLoggingFolderInExplorer_Click(sender As Object, e As EventArgs) Handles mnuOptionsOpenLoggingFolderInExplorer.Click
-        RunExplorer(LoggingPathInUse)
+        ' One argument: quoted for its spaces, without the trailing "\" that would escape the quote.
+        RunExplorer(Chr(34) & LoggingPathInUse.TrimEnd("\"c) & Chr(34))
     End Sub
 
     Private Sub mnuOptionsResetLoggingPathToDefault_Click(sender As Object, e As EventArgs) Handles mnuOptionsResetLoggingPathToDefault.Click

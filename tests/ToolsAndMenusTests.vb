@@ -1,8 +1,8 @@
 Imports ObreLia.My
 
 ''' <summary>
-''' The Tools menu and toolbar (what they start is read from the log of the Windows tools'
-''' stand-in, stubs/windows-tools), the Information Tabs menu, the tabs' Preferences buttons and
+''' The Tools menu and toolbar and Open Logging Folder (what they start is read from the log of the
+''' Windows tools' stand-in, stubs/windows-tools), the Information Tabs menu, the tabs' Preferences buttons and
 ''' the report's current line.
 ''' </summary>
 Public Class ToolsAndMenusTests
@@ -12,20 +12,40 @@ Public Class ToolsAndMenusTests
         CloseProgram()
     End Sub
 
+    ''' <summary>
+    ''' Clicks the items with the tools stand-in's log in a new file, and returns its lines once each
+    ''' click's line is in.
+    ''' </summary>
+    Private Shared Function ToolsStartedBy(ParamArray items() As ToolStripItem) As String()
+        Dim strLog As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("WINDOWS_TOOLS_LOG", strLog)
+        For Each Item As ToolStripItem In items
+            Item.PerformClick()
+        Next
+        Dim Started As Date = Now
+        Do While File.ReadAllLines(strLog).Length < items.Length And Now < Started.AddSeconds(10)
+            Threading.Thread.Sleep(100)
+        Loop
+        Return File.ReadAllLines(strLog)
+    End Function
+
     <Fact>
     Public Sub ToolsMenuItemAndItsToolbarButtonStartTheirTool()
         Dim main = StartProgram("")
-        Dim strLog As String = Path.GetTempFileName()
-        Environment.SetEnvironmentVariable("WINDOWS_TOOLS_LOG", strLog)
 
-        main.mnuToolsControlPanelDeviceManager.PerformClick()
-        main.ToolStripButtonDeviceManager.PerformClick()
+        Dim Lines() As String = ToolsStartedBy(main.mnuToolsControlPanelDeviceManager, main.ToolStripButtonDeviceManager)
 
-        Dim Started As Date = Now
-        Do While File.ReadAllLines(strLog).Length < 2 And Now < Started.AddSeconds(10)
-            Threading.Thread.Sleep(100)
-        Loop
-        Assert.Equal({"mmc.exe devmgmt.msc", "mmc.exe devmgmt.msc"}, File.ReadAllLines(strLog))
+        Assert.Equal({"mmc.exe devmgmt.msc", "mmc.exe devmgmt.msc"}, Lines)
+    End Sub
+
+    <Fact>
+    Public Sub OpenLoggingFolderStartsExplorerWithTheWholeDefaultFolder()
+        Dim main = StartProgram("")
+
+        Dim Lines() As String = ToolsStartedBy(main.mnuOptionsOpenLoggingFolderInExplorer)
+
+        Dim strFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ObreLia\Windows Environment Assessment\LOGS"
+        Assert.Equal({"explorer.exe """ & strFolder & """"}, Lines)
     End Sub
 
     <Fact>
