@@ -223,6 +223,12 @@ DisplayResultsError:
         If OpenFileDialog.FileName <> "" Then
             ' FileOpen means that the file to process has been retrieved correctly
             LoggingFileName = OpenFileDialog.FileName
+            ' The selection is emptied first. Mono's LoadFile empties the box and, when that hides
+            ' the scroll bar, draws it at once with the old selection still standing; a selection
+            ' on the first line, as Top Of Log leaves it, then reaches past the emptied line and
+            ' the drawing throws, which ends the program. LoadFile replaces the selection anyway, so
+            ' nothing else changes.
+            rtbShowResults.DeselectAll()
             rtbShowResults.LoadFile(OpenFileDialog.FileName, RichTextBoxStreamType.PlainText)
 
             Dim ProblemrtbText As String
