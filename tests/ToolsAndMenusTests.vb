@@ -2,8 +2,8 @@ Imports ObreLia.My
 
 ''' <summary>
 ''' The Tools menu and toolbar and Open Logging Folder (what they start is read from the log of the
-''' Windows tools' stand-in, stubs/windows-tools), the Information Tabs menu, the tabs' Preferences buttons and
-''' the report's current line.
+''' Windows tools' stand-in, stubs/windows-tools), the Information Tabs menu, the tabs' Preferences
+''' buttons and the report's current line.
 ''' </summary>
 Public Class ToolsAndMenusTests
     Implements IDisposable
