@@ -110,8 +110,9 @@ Partial Public Class Windows_Environment_Assessment_Standard
             ITEM_DATA = listViewSource.Items(Counter).SubItems.Item(1).Text
             'Load up the field names on the row if they exist on the row currently being created
             For Counter1 = 0 To FieldsToAdd.Count - 1
-                ' If a title repeats within one group, the later value replaces the earlier one.
-                If FieldsToAdd(Counter1) = ITEM_COMPARE Then FieldNames(Counter1) = ITEM_DATA
+                ' Matched as the columns were made, trimmed and ignoring case. If a title repeats
+                ' within one group, the later value replaces the earlier one.
+                If UCase(FieldsToAdd(Counter1)) = UCase(Trim(ITEM_COMPARE)) Then FieldNames(Counter1) = ITEM_DATA
             Next Counter1
             ' The last slot always holds the Item # value, one more than the grid's RowCount when
             ' the item is read. For example, with RowCount at 3 the row being built gets "4".
@@ -120,12 +121,12 @@ Partial Public Class Windows_Environment_Assessment_Standard
             FieldNames(FieldsToAdd.Count - 1) = (DataGridDefault.RowCount + 1).ToString
         Next Counter
         'Handle last line
-        For Counter = 0 To FieldsToAdd.Count
+        For Counter = 0 To FieldsToAdd.Count - 1
             ItemsOnRow = ItemsOnRow.Concat({FieldNames(Counter)}).ToArray
         Next Counter
         ' The last group never meets a following group change, so its row is added here, after the
-        ' loop, without the blank check.
-        DataGridDefault.Rows.Add(ItemsOnRow)
+        ' loop; an empty list has no group and adds none.
+        If listViewSource.Items.Count > 0 Then DataGridDefault.Rows.Add(ItemsOnRow)
         'Show the created data grid
         DataGridDefault.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.DisplayedCells
         ResizeDataGridViewColumns(DataGridDefault, DataGridViewAutoSizeColumnMode.AllCells)

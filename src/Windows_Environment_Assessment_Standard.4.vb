@@ -477,9 +477,8 @@ Partial Public Class Windows_Environment_Assessment_Standard
         strBiosName = ""
         strBiosVersion = ""
         strBiosReleaseDate = ""
-        ' strBiosFeatures is emptied in place rather than replaced, so any holder of the same
-        ' collection sees it empty.
-        strBiosFeatures.Clear()
+        ' A new, empty list: a failed read leaves strBiosFeatures Nothing, which has no Clear.
+        strBiosFeatures = New System.Collections.ObjectModel.Collection(Of String)
         blnBiosSmBiosPresent = False
         strBiosSmBiosVersion = ""
     End Sub
@@ -505,6 +504,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
     Private Sub btnClearInfoMultimediaCodecsInformation_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnClearInfoMultimediaCodecsInformation.Click
         lstMultimediaCodecsInformation.Clear()
+        lstMultimediaCodecsInformation.Groups.Clear()
         dtaMultimediaCodecsInformation.Rows.Clear()
         dtaMultimediaCodecsInformation.Columns.Clear()
     End Sub

@@ -147,8 +147,8 @@ Partial Public Class Windows_Environment_Assessment_Standard
     ''' step.
     ''' </summary>
     Private Sub BtnDisplayResults_Click(sender As Object, e As EventArgs) Handles btnDisplayResults.Click, mnuActionsDisplayResults.Click
-        ' Any runtime error in this handler resumes at the statement after the failing one. If
-        ' LoadFile fails, the panel is still shown with whatever text it held before.
+        ' A runtime error, such as a report file that is gone, is reported and the panel is left
+        ' as it was.
         On Error GoTo DisplayResultsError
 
         If boxShowResults.Visible = False Then
@@ -165,6 +165,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
             pgProgress.Value = 0
         Else
             btnDisplayResults.Text = "Display &Results"
+            boxShowResults.Visible = False
             tabCtlInformation.SelectTab(tabSystemInformation)
             mnuSearchReport.Enabled = False
             lblApplicationStatus.Visible = True
@@ -173,7 +174,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Exit Sub
 
 DisplayResultsError:
-        Resume Next
+        MsgBox("Unable to display the assessment report '" & LoggingFileName & "'." & vbNewLine & Err.Description, MsgBoxStyle.Information, "Assessment Report Error:")
     End Sub
 
     Private Sub Btnfindnext_Click(sender As Object, e As EventArgs) Handles btnfindnext.Click
@@ -205,7 +206,9 @@ DisplayResultsError:
         frmHelp.ShowDialog()
     End Sub
 
-    Private Sub BtnHelp38_Click(sender As Object, e As EventArgs) Handles btnHelp38.Click
+    ' btnHelp38 is in BtnHelp_Click's list, which opens its topic; this handler would open the
+    ' help a second time.
+    Private Sub BtnHelp38_Click(sender As Object, e As EventArgs)
         frmHelp.ShowDialog()
     End Sub
 
@@ -218,9 +221,8 @@ DisplayResultsError:
         ' pattern in Filter, or ";", which separates patterns.
         OpenFileDialog.Filter = strCompanyBranding & " WEA Result Files|[" & strCompanyBranding & "_WEA]*.txt"
         OpenFileDialog.InitialDirectory = LoggingPathInUse
-        OpenFileDialog.ShowDialog()
 
-        If OpenFileDialog.FileName <> "" Then
+        If OpenFileDialog.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog.FileName <> "" Then
             ' FileOpen means that the file to process has been retrieved correctly
             LoggingFileName = OpenFileDialog.FileName
             ' The selection is emptied first. Mono's LoadFile empties the box and, when that hides

@@ -1003,8 +1003,6 @@ Partial Public Class Windows_Environment_Assessment_Standard
     ''' box checked, GetComputerSystemInformation runs every section.
     ''' </summary>
     Private Sub BtnRefreshTabs_Click(sender As Object, e As EventArgs) Handles btnRefreshTabs.Click, mnuActionsRefreshTabs.Click
-        ' GetComputerSystemInformation adds the processor line to the label's text.
-        lblProcessor.Text = ""
         Call GetComputerSystemInformation()
     End Sub
 

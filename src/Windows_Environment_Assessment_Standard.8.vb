@@ -136,7 +136,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
                         lstBIOSInformation.Items.Add(itm2)
                     Next
                 Else
-                    lstBIOSInformation.Items.Add("Not Available")
+                    lstBIOSInformation.Items.Add(New ListViewItem("Not Available", grp))
                 End If
             End With
 

@@ -88,9 +88,14 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Dim processorSearcher As New ManagementObjectSearcher("Select * from Win32_Processor")
         Dim processorCollection As ManagementObjectCollection = processorSearcher.[Get]()
 
+        ' Emptied first, so a second scan shows each processor once, each on a line of its own.
+        lblProcessor.Text = ""
         For Each processorInfo As ManagementObject In processorCollection
+            If lblProcessor.Text <> "" Then lblProcessor.Text = lblProcessor.Text & vbNewLine
             lblProcessor.Text = lblProcessor.Text & "Processor: " & processorInfo("name") & " - " & "Running at: " & myWMI.ProcessorMaxClockSpeed & " Mhz" & " - " & "(Cores: " & myWMI.ProcessorNumberOfCores & " / Logical: " & myWMI.ProcessorNumberOfLogicalProcessors & ")"
         Next
+        processorCollection.Dispose()
+        processorSearcher.Dispose()
         processorSearcher = Nothing
 
         Dim objSearcher_Bios As New ManagementObjectSearcher("Select * from Win32_BIOS")
@@ -632,8 +637,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
                 strDeterminedLanguage = "en-us"
         End Select
 
-        ' This 16.0 lookup always replaces the 15.0 result. When the 16.0 value is missing the
-        ' language becomes en-us, even if 15.0 had one.
+        ' This 16.0 lookup replaces the 15.0 result, unless the 16.0 value is missing.
         Dim strMSOnePSRegEntry64 As String = CStr(Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Office\16.0\Common\LanguageResources", "UILanguage", ""))
 
         Select Case strMSOnePSRegEntry64
@@ -651,6 +655,8 @@ Partial Public Class Windows_Environment_Assessment_Standard
                 strDeterminedLanguage = "pt-br"
             Case "1049"
                 strDeterminedLanguage = "ru-ru"
+            Case ""
+                ' No Office 16.0 language: the 15.0 one stands.
             Case Else
                 strDeterminedLanguage = "en-us"
         End Select
@@ -775,11 +781,11 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
         If strDisplayLanguage = "" Then
             Select Case strDeterminedLanguage
-                Case "English"
+                Case "en-us"
                     strDisplayLanguage = "English"
-                Case "French"
+                Case "fr-fr"
                     strDisplayLanguage = "French"
-                Case "Portuguese"
+                Case "pt-br"
                     strDisplayLanguage = "Portuguese"
                 Case Else
                     strDisplayLanguage = "English"

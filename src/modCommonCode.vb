@@ -116,17 +116,8 @@ Public Module modCommonCode
 
 errorhandler:
 
-        ' Only errors 5 and 72 mark the log as failed; any other error resumes at the next
-        ' statement, so CreateLogFileSuccess can still end True.
-        If (Err.Number = 5 Or Err.Number = 72) Then
-
-            CreateLogFileSuccess = False
-
-        Else
-
-            Resume Next
-
-        End If
+        ' Any error means the log was not created.
+        CreateLogFileSuccess = False
     End Sub
 
     ''' <summary>
@@ -214,17 +205,17 @@ errorhandler:
             RoundedValue = hertz / 1000000000
             FormatHertz = String.Format("{0:N2}", RoundedValue) + " GHz"
 
-        ElseIf (hertz >= 1048576) And (hertz <= 1073741823) Then
+        ElseIf (hertz >= 1000000) And (hertz <= 999999999) Then
 
             RoundedValue = hertz / 1000000
             FormatHertz = String.Format("{0:N2}", RoundedValue) + " MHz"
 
-        ElseIf (hertz >= 1024) And (hertz <= 1048575) Then
+        ElseIf (hertz >= 1000) And (hertz <= 999999) Then
 
             RoundedValue = hertz / 1000
             FormatHertz = String.Format("{0:N2}", RoundedValue) + " KHz"
 
-        ElseIf (hertz >= 0) And (hertz <= 1023) Then
+        ElseIf (hertz >= 0) And (hertz <= 999) Then
 
             RoundedValue = hertz
             FormatHertz = String.Format("{0:N0}", hertz) + " Hz"
@@ -510,7 +501,7 @@ converterror:
                             lviProperty.Text = SplitUppercaseToString(propertyData.Name)
 
                             'second subitem = property value
-                            If Not (propertyData.Value Is Nothing) And Not String.IsNullOrEmpty(propertyData.Value.ToString()) Then
+                            If Not (propertyData.Value Is Nothing) AndAlso Not String.IsNullOrEmpty(propertyData.Value.ToString()) Then
 
                                 'is it an array?
                                 Select Case propertyData.Value.GetType().ToString()
@@ -594,6 +585,7 @@ converterror:
 
             listView.Visible = True
             listView.ResumeLayout()
+            MgmtClass.Dispose()
 
         End Try
 
@@ -846,7 +838,7 @@ errorhandler:
     Public Const EM_LINESCROLL As Integer = &HB6
     Public Const mUnknown As String = "Unknown"
     Public Const SB_VERT As Integer = &H1
-    Public Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal hProcess As IntPtr, ByVal dwMinimumWorkingSetSize As Integer, ByVal dwMaximumWorkingSetSize As Integer) As Integer
+    Public Declare Function SetProcessWorkingSetSize Lib "kernel32.dll" (ByVal hProcess As IntPtr, ByVal dwMinimumWorkingSetSize As IntPtr, ByVal dwMaximumWorkingSetSize As IntPtr) As Integer
     Public SkypeForBusiness15AutoOpenMainWindowWhenStartup As String
     Public SkypeForBusiness15ServerSipUri As String
     Public SkypeForBusiness15AutoSignInWhenUserSessionStarts As String
@@ -1009,7 +1001,8 @@ errorhandler:
         dtmDate = dtmDate / 60 / 24
         On Error Resume Next
 
-        Dim LongDateDifference As Double = DateDiff(DateInterval.Day, #1/1/1601#, #1/1/1900#)
+        ' OLE Automation dates count from 30 December 1899.
+        Dim LongDateDifference As Double = DateDiff(DateInterval.Day, #1/1/1601#, #12/30/1899#)
 
         IInteger8Date = Date.FromOADate(dtmDate - LongDateDifference)
 

@@ -56,12 +56,13 @@ Module modEventErrorInformation
             End If
         End If
 
-        sql = "Select * from Win32_NTLogEvent WHERE TimeWritten >= '" & datSqlDateTime.ToString & "'"
+        ' The cutoff goes in WMI's own datetime form, which no culture changes.
+        sql = "Select * from Win32_NTLogEvent WHERE TimeWritten >= '" & ManagementDateTimeConverter.ToDmtfDateTime(datSqlDateTime) & "'"
 
         ' With no box checked there is no type clause, so events of every type within the period
-        ' are listed.
+        ' are listed. The types are bracketed, so the period holds for each of them.
         If strSqlWhereEventType <> "" Then
-            sql += " AND " & strSqlWhereEventType
+            sql += " AND (" & strSqlWhereEventType & ")"
         End If
 
         ManagementInfoToListView(sql, Windows_Environment_Assessment_Standard.lstEventErrorLogs, True, 200, 2000, blnEventErrorLogsCancelFlag, Windows_Environment_Assessment_Standard.lblEventErrorLogsCount)

@@ -145,6 +145,9 @@ Module modFileAssociationsInformation
                             strKeyPathProgIDAction = strDefaultValue & "\Shell\" & strCommandsSubKey.ToString & "\Command\"
 
                             If Classes.OpenSubKey(strKeyPathProgIDAction) IsNot Nothing Then
+                                ' Emptied first: a Command key with no value leaves it empty
+                                ' rather than holding the previous verb's command.
+                                strActionsCommands1 = ""
                                 strActionsCommands1 = Classes.OpenSubKey(strKeyPathProgIDAction).GetValue("").ToString
                                 ' The first verb starts the lists; each later verb is appended
                                 ' after a line feed.
@@ -264,6 +267,7 @@ Module modFileAssociationsInformation
                     ' </SIU>
 
                 End If
+                rkRegistryKey.Close()
             End If
 
             Application.DoEvents()

@@ -184,8 +184,10 @@ Module modInstalledApplications
                     ' Pumps pending UI messages so the form repaints and a Cancel click can
                     ' set the flag checked at the top of both loops.
                     Application.DoEvents()
+                    If SubKey IsNot Nothing Then SubKey.Close()
 
                 Next
+                MyRegkey.Close()
             Next
         End With
     End Sub

@@ -60,13 +60,14 @@ Module modPrinterRelatedInformation
                 WriteLogBlankLine()
             End If
 
-            .lblPrinterDriversStatus.Text = ""
-            .btnCancelPrinterDrivers.Enabled = False
-            .btnPopulatePrinterDrivers.Enabled = True
         End With
 
 GetPrinterDriversInformationToLog_Exit:
-        ' Runs on both the normal and the error path, so the flag is left clear after every call.
+        ' Runs on both the normal and the error path, so Populate can be used again and the flag is
+        ' left clear after every call.
+        Windows_Environment_Assessment_Standard.lblPrinterDriversStatus.Text = ""
+        Windows_Environment_Assessment_Standard.btnCancelPrinterDrivers.Enabled = False
+        Windows_Environment_Assessment_Standard.btnPopulatePrinterDrivers.Enabled = True
         blnPrinterDriversCancelFlag = False
         Exit Sub
 
@@ -123,12 +124,12 @@ GetPrinterDriversInformationToLog_Error:
                 WriteLogBlankLine()
             End If
 
-            .lblPrinterInformationStatus.Text = ""
-            .btnCancelPrinterInformation.Enabled = False
-            .btnPopulatePrinterInformation.Enabled = True
         End With
 
 GetPrinterInformationToLog_Exit:
+        Windows_Environment_Assessment_Standard.lblPrinterInformationStatus.Text = ""
+        Windows_Environment_Assessment_Standard.btnCancelPrinterInformation.Enabled = False
+        Windows_Environment_Assessment_Standard.btnPopulatePrinterInformation.Enabled = True
         blnPrinterInformationCancelFlag = False
         Exit Sub
 
@@ -186,12 +187,12 @@ GetPrinterInformationToLog_Error:
                 WriteLogBlankLine()
             End If
 
-            .lblPrintJobsInformationStatus.Text = ""
-            .btnCancelPrintJobs.Enabled = False
-            .btnPopulatePrintJobs.Enabled = True
         End With
 
 GetPrintJobsInformationToLog_Exit:
+        Windows_Environment_Assessment_Standard.lblPrintJobsInformationStatus.Text = ""
+        Windows_Environment_Assessment_Standard.btnCancelPrintJobs.Enabled = False
+        Windows_Environment_Assessment_Standard.btnPopulatePrintJobs.Enabled = True
         blnPrintJobsCancelFlag = False
         Exit Sub
 

@@ -31,9 +31,8 @@ Module modReliabilityRecordsInformation
             ' Putting the short date string back into a Date drops the time part. The 7-day
             ' example becomes midnight seven days earlier, and 0 days becomes today's midnight.
             strDateSet = strDateSet.ToShortDateString
-            ' The cutoff is written with Date.ToString, so its text follows the current culture's
-            ' date and time format.
-            strQuery = "SELECT * FROM Win32_ReliabilityRecords Where TimeGenerated >= '" & strDateSet.ToString & "'"
+            ' The cutoff goes in WMI's own datetime form, which no culture changes.
+            strQuery = "SELECT * FROM Win32_ReliabilityRecords Where TimeGenerated >= '" & System.Management.ManagementDateTimeConverter.ToDmtfDateTime(strDateSet) & "'"
 
             ' A full WQL SELECT is passed here, where the other routines pass only a class name.
             ManagementInfoToListView(strQuery, .lstReliabilityRecords, True, 200, 2000, blnReliabilityRecordsCancelFlag, .lblReliabilityRecordsCount)
@@ -66,12 +65,13 @@ Module modReliabilityRecordsInformation
                 WriteLogBlankLine()
             End If
 
-            .lblReliabilityRecordsStatus.Text = ""
-            .btnCancelReliabilityRecords.Enabled = False
-            .btnPopulateReliabilityRecords.Enabled = True
         End With
 
 GetReliabilityRecordsInformationToLog_Exit:
+        ' Runs on both the normal and the error path, so Populate can be used again.
+        Windows_Environment_Assessment_Standard.lblReliabilityRecordsStatus.Text = ""
+        Windows_Environment_Assessment_Standard.btnCancelReliabilityRecords.Enabled = False
+        Windows_Environment_Assessment_Standard.btnPopulateReliabilityRecords.Enabled = True
         blnReliabilityRecordsCancelFlag = False
         Exit Sub
 

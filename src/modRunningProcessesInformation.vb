@@ -48,12 +48,13 @@ Module modRunningProcessesInformation
                 WriteLogBlankLine()
             End If
 
-            .lblRunningProcessesStatus.Text = ""
-            .btnCancelRunningProcesses.Enabled = False
-            .btnPopulateRunningProcesses.Enabled = True
         End With
 
 GetRunningProcessesToLog_Exit:
+        ' Runs on both the normal and the error path, so Populate can be used again.
+        Windows_Environment_Assessment_Standard.lblRunningProcessesStatus.Text = ""
+        Windows_Environment_Assessment_Standard.btnCancelRunningProcesses.Enabled = False
+        Windows_Environment_Assessment_Standard.btnPopulateRunningProcesses.Enabled = True
         blnRunningProcessesCancelFlag = False
         Exit Sub
 

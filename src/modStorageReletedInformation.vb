@@ -357,8 +357,8 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
         Dim strDescription As String = ""
         Dim strDeviceID As String = ""
         Dim strSize As String = ""
-        Dim sinSize As Single = 0
-        Dim sinFreeSpace As Single = 0
+        Dim sinSize As Double = 0
+        Dim sinFreeSpace As Double = 0
         Dim sinFreeSpacePercent As Single = 0
         Dim strMediaType As String = ""
         Dim strMediaTypeValue As String = ""
@@ -486,7 +486,7 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                 strDriveType = strDriveType
                 strFileSystem = queryitem("FileSystem")
 
-                ' Multiplying by 1 forces a numeric conversion of the WMI value into the Single.
+                ' Multiplying by 1 forces a numeric conversion of the WMI value into the Double.
                 ' If the read fails, the value stays at 0 from the reset.
                 sinFreeSpace = queryitem("FreeSpace") * 1
                 ' Codes not listed here leave the media type empty.
@@ -506,9 +506,7 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                 End Select
                 strMediaType = strMediaTypeValue
                 strProviderName = queryitem("ProviderName")
-                ' Single keeps about 7 significant digits, so large byte counts are rounded. For
-                ' example, 500,107,862,016 is stored as 500,107,870,208, a multiple of 32,768 at
-                ' that size. Every later display and log line shows the rounded value.
+                ' A Double holds any disk's byte count exactly.
                 sinSize = queryitem("Size") * 1
 
                 strSupportsDiskQuotas = queryitem("SupportsDiskQuotas")

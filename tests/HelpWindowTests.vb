@@ -3,7 +3,8 @@ Imports ObreLia.My.Resources
 
 ''' <summary>
 ''' The help window as the main window opens it: BtnHelp_Click sets intHelpItem from the number in
-''' the Help button's name and then shows frmHelp (modal there; shown non-modally here).
+''' the Help button's name and then shows frmHelp (modal there; shown non-modally here, but for
+''' the test of a Help button's click).
 ''' </summary>
 Public Class HelpWindowTests
     Implements IDisposable
@@ -29,6 +30,16 @@ Public Class HelpWindowTests
         Finally
             help.Close()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub HelpButtonOfATabOpensTheHelpOnce()
+        Dim main = StartProgram("")
+        main.tabCtlInformation.SelectTab(main.tabIPV4NetworkTables)
+
+        Dim Shown = AnswerModals(Sub() main.btnHelp38.PerformClick())
+
+        Assert.Equal({MyProject.Forms.frmHelp.Text}, Shown)
     End Sub
 
     <Fact>

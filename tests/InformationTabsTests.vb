@@ -99,10 +99,11 @@ Public Class InformationTabsTests
         Using ProgId = Registry.ClassesRoot.CreateSubKey("WTest.File")
             ProgId.SetValue("", "W Test File")
         End Using
-        ' The grid places seven command columns, so the class has seven verbs.
+        ' The grid places seven command columns, so the class has seven verbs; play's command is
+        ' empty.
         For Each Verb In {"open", "edit", "print", "printto", "new", "play", "preview"}
             Using Command = Registry.ClassesRoot.CreateSubKey("WTest.File\shell\" & Verb & "\command")
-                Command.SetValue("", "wtest.exe /" & Verb)
+                If Verb <> "play" Then Command.SetValue("", "wtest.exe /" & Verb)
             End Using
         Next
 
@@ -113,7 +114,9 @@ Public Class InformationTabsTests
         Dim Row = main.dtaFileAssociations.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Class Name").Value) = ".wtest").Index
         Assert.Equal("W Test File", Cell(main.dtaFileAssociations, Row, "Description"))
         Assert.Equal("text/x-wtest", Cell(main.dtaFileAssociations, Row, "Content Type"))
-        Assert.Contains("OPEN  -  wtest.exe /open", Enumerable.Range(1, 7).Select(Function(i) Cell(main.dtaFileAssociations, Row, "Actions / Command  (" & i & ")")))
+        Dim Commands = Enumerable.Range(1, 7).Select(Function(i) Cell(main.dtaFileAssociations, Row, "Actions / Command  (" & i & ")"))
+        Assert.Contains("OPEN  -  wtest.exe /open", Commands)
+        Assert.Contains("PLAY  -  ", Commands)
     End Sub
 
     <Fact>

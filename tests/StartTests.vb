@@ -1,3 +1,4 @@
+Imports Microsoft.Win32
 Imports ObreLia.My
 
 ''' <summary>
@@ -25,6 +26,24 @@ Public Class StartTests
         Assert.Equal("Computer Display Info: Test Display Adapter", main.lblComputerVideoAdapter.Text)
         Assert.EndsWith("(Domain: test.example)", main.lblCurrentUser.Text)
         Assert.Equal("TESTER", strLoggedOnUserName)
+    End Sub
+
+    <Fact>
+    Public Sub OfficeVersionShowsTheLanguageOfOffice2013WhenItIsTheOnlyOffice()
+        Const Office15 As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\Office\15.0\"
+        Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Office\15.0\Common\LanguageResources", "UILanguage", "1036")
+        Registry.SetValue(Office15 & "Outlook", "Bitness", "x86")
+        Registry.SetValue(Office15 & "Common\ProductVersion", "LastProduct", "15.0.4569.1506")
+        strDisplayLanguage = ""
+        Try
+            Dim main = StartProgram("")
+
+            Assert.Equal("Office Version Installed: 15.0.4569.1506 - x86 - 1036 - fr-fr", main.lblOfficeVersion.Text)
+            Assert.Equal("French", strDisplayLanguage)
+        Finally
+            Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Office", False)
+            Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Wow6432Node\Microsoft\Office", False)
+        End Try
     End Sub
 
     <Fact>

@@ -62,6 +62,48 @@ Friend Module TestProgram
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' Runs the action while a timer of this thread, ticking inside each modal window the action
+    ''' opens (a dialog, a message box), answers it: it clicks the window's button of that text, or
+    ''' else closes the window with Cancel. Returns the windows' titles, one per window shown.
+    ''' </summary>
+    Friend Function AnswerModals(action As Action, Optional strButton As String = "") As List(Of String)
+        Dim Titles As New List(Of String)
+        Dim Answerer As New Timer With {.Interval = 200}
+        AddHandler Answerer.Tick, Sub()
+                                      For Each Modal In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                                          Titles.Add(Modal.Text)
+                                          Dim Answer = AllControls(Modal).OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = strButton)
+                                          If Answer IsNot Nothing Then Answer.PerformClick() Else Modal.DialogResult = DialogResult.Cancel
+                                      Next
+                                  End Sub
+        Answerer.Start()
+        Try
+            action()
+        Finally
+            Answerer.Dispose()
+        End Try
+        Return Titles
+    End Function
+
+    ''' <summary>
+    ''' Runs the action in a culture that writes the day before the month (en-GB), answering any
+    ''' message box it shows.
+    ''' </summary>
+    Friend Sub InDayFirstCulture(action As Action)
+        Dim Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            AnswerModals(action)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+    End Sub
+
+    Private Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
     ''' <summary>The group headers of a list, in order: one group per object.</summary>
     Friend Function Headers(list As ListView) As String()
         Return list.Groups.Cast(Of ListViewGroup).Select(Function(g) g.Header).ToArray()

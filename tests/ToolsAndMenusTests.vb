@@ -61,20 +61,10 @@ Public Class ToolsAndMenusTests
     Public Sub TabsPreferencesButtonOpensThePreferences()
         Dim main = StartProgram("")
         main.tabCtlInformation.SelectTab(main.tabCPUInformation)
-        Dim blnShownModal As Boolean
-        ' The preferences are modal: a timer of this thread, ticking inside the dialog, reads and
-        ' closes it.
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    closer.Stop()
-                                    blnShownModal = MyProject.Forms.frmpreferences.Visible And MyProject.Forms.frmpreferences.Modal
-                                    MyProject.Forms.frmpreferences.Close()
-                                End Sub
-        closer.Start()
 
-        main.btnPreferencesCPUInformation.PerformClick()
+        Dim Shown = AnswerModals(Sub() main.btnPreferencesCPUInformation.PerformClick())
 
-        Assert.True(blnShownModal)
+        Assert.Equal({MyProject.Forms.frmpreferences.Text}, Shown)
     End Sub
 
     <Fact>

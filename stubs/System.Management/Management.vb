@@ -158,7 +158,8 @@ Public NotInheritable Class ManagementDateTimeConverter
         End Try
     End Function
 
-    Friend Shared Function ToDmtfDateTime(localTime As DateTime) As String
+    ''' <summary>A local time as a DMTF datetime, with the local offset from UTC.</summary>
+    Public Shared Function ToDmtfDateTime(localTime As DateTime) As String
         Dim OffsetMinutes = CInt(TimeZoneInfo.Local.GetUtcOffset(localTime).TotalMinutes)
         Return localTime.ToString("yyyyMMddHHmmss.ffffff", CultureInfo.InvariantCulture) & If(OffsetMinutes < 0, "-", "+") & Math.Abs(OffsetMinutes).ToString("000")
     End Function

@@ -158,7 +158,8 @@ Friend Module Wql
 
         ''' <summary>
         ''' Text compares without regard to case; a datetime property compares as a date with a DMTF
-        ''' string or a date in the current culture's format. Nulls and arrays match nothing.
+        ''' string or, as WMI reads other date text, one with the month before the day, whatever the
+        ''' program's culture. Nulls and arrays match nothing.
         ''' </summary>
         Private Shared Function Compare(left As PropertyData, op As String, right As PropertyData) As Boolean
             Dim L = left.Value, R = right.Value
@@ -190,7 +191,7 @@ Friend Module Wql
         Private Shared Function ToDate(value As Object) As DateTime
             Dim Text = Convert.ToString(value, CultureInfo.InvariantCulture)
             If Regex.IsMatch(Text, "^[0-9]{14}\.[0-9]{6}[+-][0-9]{3}$") Then Return ManagementDateTimeConverter.ToDateTime(Text)
-            Return DateTime.Parse(Text, CultureInfo.CurrentCulture)
+            Return DateTime.Parse(Text, CultureInfo.InvariantCulture)
         End Function
     End Class
 End Module
