@@ -1,4 +1,0 @@
-Partial Class Windows_Environment_Assessment_Standard
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,6 +1,0 @@
-Imports Microsoft.Win32
-Imports System.Management
-Partial Public Class Windows_Environment_Assessment_Standard
-    Inherits System.Windows.Forms.Form
-
-End Class
