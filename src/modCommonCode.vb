@@ -68,9 +68,6 @@ Public Module modCommonCode
     Public CustomLoggingFilePath As Boolean
     Public DefaultGridColumnSize As Integer = 100
     Public MinimumGridColumnSize As Integer = 100
-    <DllImport("user32.dll", EntryPoint:="ConvertTimeFromUtc")>
-    Public Function ConvertTimeFromUtc(dateTime As DateTime, destinationTimeZone As TimeZoneInfo) As DateTime
-    End Function
     Public DeterminedLanguage As String
     Public Diagmode As Boolean = False
     Public DontLogBackgroundFlag As Boolean
@@ -828,6 +825,7 @@ errorhandler:
     Public SEPProductName As String
     Public SEPProductVersion As String
 
+    <DllImport("user32.dll", EntryPoint:="SetScrollPos")>
     Public Function SetScrollPos(
                             ByVal hWnd As IntPtr,
                             ByVal nBar As Integer,
