@@ -594,7 +594,7 @@ ErrorHandler:
         RunNetworkAdapters()
     End Sub
 
-    Private Sub NetworkAdaptersToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsNetworkNetworkAdapters.Click
+    Private Sub mnuInformationTabsNetworkNetworkAdapters_Click(sender As Object, e As EventArgs) Handles mnuInformationTabsNetworkNetworkAdapters.Click
         tabCtlInformation.SelectTab(tabNetworkAdapters)
     End Sub
 

@@ -24,7 +24,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
     ''' and the rest of the tick still runs. Every enable flag below is set again from live state on
     ''' each tick, so a value set elsewhere lasts only until the next tick.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles TimerBackgroundTasks.Tick
+    Private Sub TimerBackgroundTasks_Tick(sender As Object, e As EventArgs) Handles TimerBackgroundTasks.Tick
         On Error Resume Next
         Dim intGraphScale As Integer
 
@@ -568,7 +568,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
     ''' ShowDialog stays here until the help window closes, and this form cannot take input
     ''' meanwhile.
     ''' </summary>
-    Private Sub ToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles mnuHelpViewHelp.Click
+    Private Sub mnuHelpViewHelp_Click(sender As Object, e As EventArgs) Handles mnuHelpViewHelp.Click
         frmHelp.ShowDialog()
     End Sub
 
