@@ -24,9 +24,9 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Dim Counter As Integer
         Dim ItemsOnRow() As String
 
-        ' FieldNames has 101 slots (0 to 100), so the ListView may hold at most 100 distinct
+        ' FieldValues has 101 slots (0 to 100), so the ListView may hold at most 100 distinct
         ' titles plus the Item # column. More would index past the array.
-        Dim FieldNames(100) As String
+        Dim FieldValues(100) As String
 
         DataGridDefault = DataGridDestination
         ' Rows and columns are cleared, so a grid filled again holds one set of columns.
@@ -77,23 +77,23 @@ Partial Public Class Windows_Environment_Assessment_Standard
                 ConfirmedNewRow = False
             End If
             ' The first item always passes here because the compare value starts empty and a hash
-            ' string never is. Its flush adds nothing, as FieldNames is still all empty.
+            ' string never is. Its flush adds nothing, as FieldValues is still all empty.
             If ConfirmedNewRow = True Then
                 'Only add the row when at least one of its fields holds data
-                Dim BlankRowNotAdded As Boolean = False
+                Dim RowHasData As Boolean = False
                 'CREATE the EXISTING ROW
                 For Counter1 = 0 To FieldsToAdd.Count - 1
-                    ' FieldNames is indexed like FieldsToAdd, so slot N fills column N of the new
+                    ' FieldValues is indexed like FieldsToAdd, so slot N fills column N of the new
                     ' row.
-                    ItemsOnRow = ItemsOnRow.Concat({FieldNames(Counter1)}).ToArray
-                    If FieldNames(Counter1) = "" Then
+                    ItemsOnRow = ItemsOnRow.Concat({FieldValues(Counter1)}).ToArray
+                    If FieldValues(Counter1) = "" Then
 
                     Else
-                        BlankRowNotAdded = True
+                        RowHasData = True
                     End If
                 Next Counter1
                 'ADD the EXISTING ROW
-                If ItemsOnRow.Count > 0 And BlankRowNotAdded = True Then
+                If ItemsOnRow.Count > 0 And RowHasData = True Then
                     ' Since the Item # slot is set for every item read, this test holds back only
                     ' the empty flush made when the very first item arrives.
                     DataGridDefault.Rows.Add(ItemsOnRow)
@@ -101,8 +101,8 @@ Partial Public Class Windows_Environment_Assessment_Standard
                 'CLEAR the ROW for the NEWEST ITEM
                 ItemsOnRow = {}
                 'CLEAR the ROW FIELDS for the NEWEST ITEM creation
-                Array.Clear(FieldNames, 0, FieldNames.Length)
-                BlankRowNotAdded = False
+                Array.Clear(FieldValues, 0, FieldValues.Length)
+                RowHasData = False
             End If
             ITEM_COMPARE = listViewSource.Items(Counter).Text
             ' Each item must have at least one subitem, because the value is read from the second
@@ -112,17 +112,17 @@ Partial Public Class Windows_Environment_Assessment_Standard
             For Counter1 = 0 To FieldsToAdd.Count - 1
                 ' Matched as the columns were made, trimmed and ignoring case. If a title repeats
                 ' within one group, the later value replaces the earlier one.
-                If UCase(FieldsToAdd(Counter1)) = UCase(Trim(ITEM_COMPARE)) Then FieldNames(Counter1) = ITEM_DATA
+                If UCase(FieldsToAdd(Counter1)) = UCase(Trim(ITEM_COMPARE)) Then FieldValues(Counter1) = ITEM_DATA
             Next Counter1
             ' The last slot always holds the Item # value, one more than the grid's RowCount when
             ' the item is read. For example, with RowCount at 3 the row being built gets "4".
             ' Because this slot is filled for every item, no group that has items ever counts as
             ' blank.
-            FieldNames(FieldsToAdd.Count - 1) = (DataGridDefault.RowCount + 1).ToString
+            FieldValues(FieldsToAdd.Count - 1) = (DataGridDefault.RowCount + 1).ToString
         Next Counter
         'Handle last line
         For Counter = 0 To FieldsToAdd.Count - 1
-            ItemsOnRow = ItemsOnRow.Concat({FieldNames(Counter)}).ToArray
+            ItemsOnRow = ItemsOnRow.Concat({FieldValues(Counter)}).ToArray
         Next Counter
         ' The last group never meets a following group change, so its row is added here, after the
         ' loop; an empty list has no group and adds none.

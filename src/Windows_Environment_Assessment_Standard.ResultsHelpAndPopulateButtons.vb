@@ -16,22 +16,22 @@ Partial Public Class Windows_Environment_Assessment_Standard
     ''' </summary>
     Private Sub BtnCopySystemInformation_Click(sender As Object, e As EventArgs) Handles btnCopySystemInformation.Click
         Dim StringToCopy As String
-        Dim OsVersion As String
-        Dim physicalMemoryKB As Integer
+        Dim OsArchitecture As String
+        Dim physicalMemoryMB As Integer
 
         ' Is64BitOperatingSystem describes Windows itself, not this process, so a 32-bit process
         ' on 64-bit Windows still reports 64-bit.
         If Environment.Is64BitOperatingSystem = False Then
-            OsVersion = "32-bit"
+            OsArchitecture = "32-bit"
         Else
-            OsVersion = "64-bit"
+            OsArchitecture = "64-bit"
         End If
 
         Dim objWMI As New WMI
 
         ' Label texts are copied as they stand with no caption added, so each label must already
         ' carry its own caption. Only the date, language, OS and WMI lines get captions here.
-        StringToCopy = "The Computer System's Information" & ControlChars.CrLf & "Current Date/Time: " & Date.Now.ToLongDateString & "  " & Date.Now.ToLongTimeString & ControlChars.CrLf & lblCurrentUser.Text & ControlChars.CrLf & lblComputerName.Text & ControlChars.CrLf & lblProcessor.Text & ControlChars.CrLf & lblComputerVideoAdapter.Text & ControlChars.CrLf & lblDisplayResolution.Text & ControlChars.CrLf & lblIPAddress.Text & ControlChars.CrLf & lblCDriveSpace.Text & ControlChars.CrLf & "Computer Language: " & CultureInfo.CurrentCulture.DisplayName & ControlChars.CrLf & "Operating System Version: " & My.Computer.Info.OSFullName.ToString & " - " & objWMI.OSVersion & " - " & OsVersion & ControlChars.CrLf
+        StringToCopy = "The Computer System's Information" & ControlChars.CrLf & "Current Date/Time: " & Date.Now.ToLongDateString & "  " & Date.Now.ToLongTimeString & ControlChars.CrLf & lblCurrentUser.Text & ControlChars.CrLf & lblComputerName.Text & ControlChars.CrLf & lblProcessor.Text & ControlChars.CrLf & lblComputerVideoAdapter.Text & ControlChars.CrLf & lblDisplayResolution.Text & ControlChars.CrLf & lblIPAddress.Text & ControlChars.CrLf & lblCDriveSpace.Text & ControlChars.CrLf & "Computer Language: " & CultureInfo.CurrentCulture.DisplayName & ControlChars.CrLf & "Operating System Version: " & My.Computer.Info.OSFullName.ToString & " - " & objWMI.OSVersion & " - " & OsArchitecture & ControlChars.CrLf
 
         With objWMI
             ' Both dates must be DMTF datetime strings. ManagementDateTimeConverter.ToDateTime
@@ -43,13 +43,13 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
         StringToCopy = StringToCopy & lblOfficeVersion.Text & ControlChars.CrLf
 
-        ' Dividing by 1024 twice gives megabytes, not kilobytes. CInt rounds to the nearest whole
+        ' Dividing by 1024 twice gives megabytes. CInt rounds to the nearest whole
         ' number (halves to even), but Int below truncates. So a total of 8106.6 MB shows as 8107
         ' here and 8106 under "Total Physical Memory", while 8,589,934,592 bytes shows 8192 on
         ' both lines.
-        physicalMemoryKB = CInt(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024)
+        physicalMemoryMB = CInt(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024)
 
-        StringToCopy = StringToCopy & "Memory: " & physicalMemoryKB.ToString & "MB RAM" & ControlChars.CrLf & "Total Physical Memory: " & Int(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Total Virtual Memory: " & Int(My.Computer.Info.TotalVirtualMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Available Virtual Memory: " & Int(My.Computer.Info.AvailableVirtualMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Available Physical Memory: " & Int(My.Computer.Info.AvailablePhysicalMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf
+        StringToCopy = StringToCopy & "Memory: " & physicalMemoryMB.ToString & "MB RAM" & ControlChars.CrLf & "Total Physical Memory: " & Int(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Total Virtual Memory: " & Int(My.Computer.Info.TotalVirtualMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Available Virtual Memory: " & Int(My.Computer.Info.AvailableVirtualMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Available Physical Memory: " & Int(My.Computer.Info.AvailablePhysicalMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf
 
 
         ' Clipboard.SetText rejects an empty string. Here the text always starts with a heading,

@@ -14,7 +14,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Dim strDeterminedLanguage As String = ""
         Dim strRegistryBitness32Bit As String = ""
         Dim strRegistryBitness64Bit As String = ""
-        Dim strRegistryBitnessUnknown As String = ""
+        Dim strOffice2013VersionWow6432Node As String = ""
         Dim strRegistryBitness32Bit2 As String = ""
         Dim strFinalRegistryBitness As String = ""
         Dim strCurrentDirectory As String
@@ -129,14 +129,14 @@ Partial Public Class Windows_Environment_Assessment_Standard
         lblComputerVideoAdapter.Text = "Computer Display Info: " & strVideoCardName
 
 
-        Dim intScreenRes1, intScreenRes2 As Integer
+        Dim intScreenWidth, intScreenHeight As Integer
 
         ' Only the primary screen's size is reported.
-        intScreenRes1 = Screen.PrimaryScreen.Bounds.Width
+        intScreenWidth = Screen.PrimaryScreen.Bounds.Width
 
-        intScreenRes2 = Screen.PrimaryScreen.Bounds.Height
+        intScreenHeight = Screen.PrimaryScreen.Bounds.Height
 
-        lblDisplayResolution.Text = "Screen Resolution: " & intScreenRes1 & " X " & intScreenRes2
+        lblDisplayResolution.Text = "Screen Resolution: " & intScreenWidth & " X " & intScreenHeight
 
         'this portion is used to determine the location that the application is running from
 
@@ -613,12 +613,12 @@ Partial Public Class Windows_Environment_Assessment_Standard
         ' The Office check runs on every call, whatever the auto-populate settings.
         lblApplicationStatus.Text = lblApplicationStatus.Text & "Office Version Information" & vbNewLine
 
-        Dim strMSOnePSRegEntry32 As String = CStr(Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Office\15.0\Common\LanguageResources", "UILanguage", ""))
+        Dim strOffice15UILanguage As String = CStr(Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Office\15.0\Common\LanguageResources", "UILanguage", ""))
 
 
         ' The value is a Windows locale ID in decimal, 1033 being en-US. Missing or unlisted
         ' values fall back to en-us.
-        Select Case strMSOnePSRegEntry32
+        Select Case strOffice15UILanguage
             Case "1043"
                 strDeterminedLanguage = "nl-nl"
             Case "1033"
@@ -638,9 +638,9 @@ Partial Public Class Windows_Environment_Assessment_Standard
         End Select
 
         ' This 16.0 lookup replaces the 15.0 result, unless the 16.0 value is missing.
-        Dim strMSOnePSRegEntry64 As String = CStr(Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Office\16.0\Common\LanguageResources", "UILanguage", ""))
+        Dim strOffice16UILanguage As String = CStr(Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Office\16.0\Common\LanguageResources", "UILanguage", ""))
 
-        Select Case strMSOnePSRegEntry64
+        Select Case strOffice16UILanguage
             Case "1043"
                 strDeterminedLanguage = "nl-nl"
             Case "1033"
@@ -691,23 +691,23 @@ Partial Public Class Windows_Environment_Assessment_Standard
             Office2013VersionInstalled = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Office\15.0\ClickToRun\REGISTRY\MACHINE\Software\Wow6432Node\Microsoft\Office\15.0\Common\ProductVersion\", "LastProduct", ""))
 
 
-            strRegistryBitnessUnknown = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\Office\15.0\Common\ProductVersion\", "LastProduct", ""))
+            strOffice2013VersionWow6432Node = CStr(Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\Office\15.0\Common\ProductVersion\", "LastProduct", ""))
 
             ' Same fallback: the ClickToRun version is kept, and the Wow6432Node one is used only
             ' when it is empty.
-            If Office2013VersionInstalled <> strRegistryBitnessUnknown Then
-                If Office2013VersionInstalled <> "" And strRegistryBitnessUnknown = "" Then
+            If Office2013VersionInstalled <> strOffice2013VersionWow6432Node Then
+                If Office2013VersionInstalled <> "" And strOffice2013VersionWow6432Node = "" Then
                     Office2013VersionInstalled = Office2013VersionInstalled
                 End If
 
-                If strRegistryBitnessUnknown <> "" And Office2013VersionInstalled = "" Then
-                    Office2013VersionInstalled = strRegistryBitnessUnknown
+                If strOffice2013VersionWow6432Node <> "" And Office2013VersionInstalled = "" Then
+                    Office2013VersionInstalled = strOffice2013VersionWow6432Node
                 End If
             End If
 
             If Office2013VersionInstalled <> "" Then
                 ' Joined as version, bitness, raw locale ID and language, each separated by " - ".
-                InstalledOfficeVersion = Office2013VersionInstalled & " - " & strRegistryBitness32Bit & " - " & strMSOnePSRegEntry32 & " - " & DeterminedLanguage
+                InstalledOfficeVersion = Office2013VersionInstalled & " - " & strRegistryBitness32Bit & " - " & strOffice15UILanguage & " - " & DeterminedLanguage
             End If
 
             ' Only the exact strings "x86" and "x64" set the flags. Any other value leaves them as
@@ -750,7 +750,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
             If Office2016VersionInstalled <> "" Then
                 ' Unlike the 15.0 string, the language is upper-cased here, giving for example
                 ' "EN-US".
-                InstalledOfficeVersion = Office2016VersionInstalled & " - " & strFinalRegistryBitness & " - " & strMSOnePSRegEntry64 & " - " & UCase(DeterminedLanguage)
+                InstalledOfficeVersion = Office2016VersionInstalled & " - " & strFinalRegistryBitness & " - " & strOffice16UILanguage & " - " & UCase(DeterminedLanguage)
             End If
 
             If strFinalRegistryBitness = "x86" Then

@@ -422,16 +422,16 @@ converterror:
 
         End If
 
-        Dim MgmtClass As New ManagementObjectSearcher(Query)
+        Dim MgmtSearcher As New ManagementObjectSearcher(Query)
         blnCancel = False
 
         Try
 
             ' Query errors such as an unknown class surface while this enumeration runs and are
             ' reported by the outer Catch.
-            For Each wmi As ManagementObject In MgmtClass.Get()
+            For Each wmi As ManagementObject In MgmtSearcher.Get()
 
-                Dim lviItem As ListViewGroup
+                Dim lvgGroup As ListViewGroup
                 counter += 1
                 If Not CounterDisplay Is Nothing Then
 
@@ -444,25 +444,25 @@ converterror:
 
                     ' Indexing a property the class does not define throws, and the Catch below
                     ' names the group from wmi.ToString. If all three exist but hold Nothing,
-                    ' lviItem is not assigned and keeps the previous object's group, because a Dim
+                    ' lvgGroup is not assigned and keeps the previous object's group, because a Dim
                     ' without an initializer inside a loop keeps its value between passes.
                     If Not wmi("Name") Is Nothing Then
 
-                        lviItem = listView.Groups.Add(counter.ToString & " - " & wmi("Name").ToString, counter.ToString & " - " & wmi("Name").ToString)
+                        lvgGroup = listView.Groups.Add(counter.ToString & " - " & wmi("Name").ToString, counter.ToString & " - " & wmi("Name").ToString)
 
                     ElseIf Not wmi("Description") Is Nothing Then
 
-                        lviItem = listView.Groups.Add(counter.ToString & " - " & wmi("Description").ToString, counter.ToString & " - " & wmi("Description").ToString)
+                        lvgGroup = listView.Groups.Add(counter.ToString & " - " & wmi("Description").ToString, counter.ToString & " - " & wmi("Description").ToString)
 
                     ElseIf Not wmi("Caption") Is Nothing Then
 
-                        lviItem = listView.Groups.Add(counter.ToString & " - " & wmi("Caption").ToString, counter.ToString & " - " & wmi("Caption").ToString)
+                        lvgGroup = listView.Groups.Add(counter.ToString & " - " & wmi("Caption").ToString, counter.ToString & " - " & wmi("Caption").ToString)
 
                     End If
 
                 Catch
 
-                    lviItem = listView.Groups.Add(counter.ToString & " - " & wmi.ToString, counter.ToString & " - " & wmi.ToString)
+                    lvgGroup = listView.Groups.Add(counter.ToString & " - " & wmi.ToString, counter.ToString & " - " & wmi.ToString)
 
                 End Try
 
@@ -479,9 +479,9 @@ converterror:
 
                         Try
 
-                            ' For the first object lviItem can still be Nothing, and the row is
+                            ' For the first object lvgGroup can still be Nothing, and the row is
                             ' then added without a group.
-                            Dim lviProperty As New ListViewItem(lviItem)
+                            Dim lviProperty As New ListViewItem(lvgGroup)
 
                             ' Count is read before the add, so the first row is light blue and
                             ' rows alternate from there.
@@ -582,7 +582,7 @@ converterror:
 
             listView.Visible = True
             listView.ResumeLayout()
-            MgmtClass.Dispose()
+            MgmtSearcher.Dispose()
 
         End Try
 
@@ -973,7 +973,7 @@ errorhandler:
     ''' <summary>
     ''' objDate is late bound and must expose HighPart and LowPart.
     ''' </summary>
-    Public Function IInteger8Date(ByVal objDate As Object, ByVal lngBias As Long) As Date
+    Public Function Integer8Date(ByVal objDate As Object, ByVal lngBias As Long) As Date
 
         Dim lngAdjust As Long
         Dim lngHigh As Long
@@ -1002,14 +1002,14 @@ errorhandler:
         ' OLE Automation dates count from 30 December 1899.
         Dim LongDateDifference As Double = DateDiff(DateInterval.Day, #1/1/1601#, #12/30/1899#)
 
-        IInteger8Date = Date.FromOADate(dtmDate - LongDateDifference)
+        Integer8Date = Date.FromOADate(dtmDate - LongDateDifference)
 
         ' A value FromOADate cannot take makes it throw, and the result then falls back to the
         ' 1601 base date.
         If Err.Number <> 0 Then
 
             On Error GoTo 0
-            IInteger8Date = #1/1/1601#
+            Integer8Date = #1/1/1601#
 
         End If
 

@@ -15,7 +15,7 @@ Module modFileAssociationsInformation
         Dim intSI_FileAssociations As Integer
         On Error GoTo ErrorHandler
         ' 1 writes each item to the log as one block; 2 writes each field with its own log call.
-        Dim intOneBaseIndex As Integer = 1
+        Dim intWriteLogOption As Integer = 1
         Dim mlv_MainListView As ListView = Windows_Environment_Assessment_Standard.lstFileAssociations
         Dim intItemCol1Width As Integer = 200
         Dim intItemCol2Width As Integer = 2000
@@ -136,10 +136,10 @@ Module modFileAssociationsInformation
                         strCommandsList = ""
                         strActionsCommandsListLine = ""
 
-                        Dim ClassesKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(strDefaultValue & "\Shell\")
+                        Dim ShellKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(strDefaultValue & "\Shell\")
                         Dim Classes = Microsoft.Win32.Registry.ClassesRoot
 
-                        For Each strCommandsSubKey As String In ClassesKey.GetSubKeyNames()
+                        For Each strCommandsSubKey As String In ShellKey.GetSubKeyNames()
                             ' Example: for ".txt" with default "txtfile", the open command is read
                             ' from txtfile\Shell\open\Command.
                             strKeyPathProgIDAction = strDefaultValue & "\Shell\" & strCommandsSubKey.ToString & "\Command\"
@@ -174,7 +174,7 @@ Module modFileAssociationsInformation
 
                         Next
                         Classes = Nothing
-                        ClassesKey = Nothing
+                        ShellKey = Nothing
                     End If
 
 
@@ -182,7 +182,7 @@ Module modFileAssociationsInformation
                     ' Increment the counter
                     intSI_FileAssociations += 1
                     If ToLog = True Then
-                        If intOneBaseIndex = 1 Then
+                        If intWriteLogOption = 1 Then
                             WriteToLog("Item # " & intSI_FileAssociations & vbCrLf &
                                        "Class Name: " & strClassName & vbCrLf &
                                        "Description: " & strDescription & vbCrLf &
@@ -192,7 +192,7 @@ Module modFileAssociationsInformation
                                        "Actions / Commands: " & vbLf &
                                        strActionsCommandsListLine, "")
                         End If
-                        If intOneBaseIndex = 2 Then
+                        If intWriteLogOption = 2 Then
 
                             WriteToLog("Item # " & intSI_FileAssociations, "")
                             WriteToLog("Class Name: " & strClassName, "")
@@ -210,47 +210,47 @@ Module modFileAssociationsInformation
 
                     ' Add New Group to listview
                     Dim Group = mlv_MainListView.Groups.Add(intSI_FileAssociations.ToString & " - " & strClassName, intSI_FileAssociations.ToString & " - " & strClassName)
-                    Dim SubItem = New ListViewItem(Group)
+                    Dim Item = New ListViewItem(Group)
 
                     ' Assign the proper alternating backgound color to the item
-                    ListItemColor(SubItem, mlv_MainListView)
+                    ListItemColor(Item, mlv_MainListView)
 
-                    SubItem.Text = "Class Name" 'This is the name of the item being enumerated
-                    SubItem.SubItems.Add(strClassName) 'This is then class name of the item
-                    mlv_MainListView.Items.Add(SubItem)
+                    Item.Text = "Class Name" 'This is the name of the item being enumerated
+                    Item.SubItems.Add(strClassName) 'This is then class name of the item
+                    mlv_MainListView.Items.Add(Item)
 
-                    SubItem = New ListViewItem(Group)
-                    ListItemColor(SubItem, mlv_MainListView)
-                    SubItem.Text = "Description"
-                    SubItem.SubItems.Add(strDescription)
-                    mlv_MainListView.Items.Add(SubItem)
+                    Item = New ListViewItem(Group)
+                    ListItemColor(Item, mlv_MainListView)
+                    Item.Text = "Description"
+                    Item.SubItems.Add(strDescription)
+                    mlv_MainListView.Items.Add(Item)
 
-                    SubItem = New ListViewItem(Group)
-                    ListItemColor(SubItem, mlv_MainListView)
-                    SubItem.Text = "Class Default Value"
-                    SubItem.SubItems.Add(strDefaultValue)
-                    mlv_MainListView.Items.Add(SubItem)
+                    Item = New ListViewItem(Group)
+                    ListItemColor(Item, mlv_MainListView)
+                    Item.Text = "Class Default Value"
+                    Item.SubItems.Add(strDefaultValue)
+                    mlv_MainListView.Items.Add(Item)
 
-                    SubItem = New ListViewItem(Group)
-                    ListItemColor(SubItem, mlv_MainListView)
-                    SubItem.Text = "Content Type"
-                    SubItem.SubItems.Add(strContentType)
-                    mlv_MainListView.Items.Add(SubItem)
+                    Item = New ListViewItem(Group)
+                    ListItemColor(Item, mlv_MainListView)
+                    Item.Text = "Content Type"
+                    Item.SubItems.Add(strContentType)
+                    mlv_MainListView.Items.Add(Item)
 
-                    SubItem = New ListViewItem(Group)
-                    ListItemColor(SubItem, mlv_MainListView)
-                    SubItem.Text = "Perceived Type"
-                    SubItem.SubItems.Add(strPerceivedType)
-                    mlv_MainListView.Items.Add(SubItem)
+                    Item = New ListViewItem(Group)
+                    ListItemColor(Item, mlv_MainListView)
+                    Item.Text = "Perceived Type"
+                    Item.SubItems.Add(strPerceivedType)
+                    mlv_MainListView.Items.Add(Item)
 
                     Dim i As Integer
                     For Each strActionsCommand As String In strActionsCommands
                         i += 1
-                        SubItem = New ListViewItem(Group)
-                        ListItemColor(SubItem, mlv_MainListView)
-                        SubItem.Text = "Actions / Command  (" & i.ToString & ")"
-                        SubItem.SubItems.Add(strActionsCommand)
-                        mlv_MainListView.Items.Add(SubItem)
+                        Item = New ListViewItem(Group)
+                        ListItemColor(Item, mlv_MainListView)
+                        Item.Text = "Actions / Command  (" & i.ToString & ")"
+                        Item.SubItems.Add(strActionsCommand)
+                        mlv_MainListView.Items.Add(Item)
                     Next
                     ' Restarting at zero numbers the next group's commands from 1.
                     i = 0

@@ -44,19 +44,19 @@ Module modInstalledApplications
             .lstInstalledApplications.SuspendLayout()
 
 
-            Dim FQItemi As Integer
+            Dim LastKeyIndex As Integer
             ' A 32-bit process that opens HKLM\SOFTWARE is redirected to Wow6432Node. Reading
             ' that key explicitly as well would list the 32-bit entries twice, so only a
             ' 64-bit process reads it.
             If Not Environment.Is64BitProcess Then
-                FQItemi = 1
+                LastKeyIndex = 1
 
             Else
-                FQItemi = 2
+                LastKeyIndex = 2
             End If
 
 
-            For i = 0 To FQItemi
+            For i = 0 To LastKeyIndex
                 If blnInstalledApplicationsCancelFlag Then Exit For
 
 

@@ -31,20 +31,20 @@ Module modNetworkingInformation
             .lblIPV4NetworkTablesCount.Text = .lstIPV4NetworkTables.Groups.Count
 
             If ToLog = True Then
-                Dim gName As String = ""
-                Dim x As String = ""
-                Dim cpt As Integer
+                Dim strText As String = ""
+                Dim strGroup As String = ""
+                Dim intIndex As Integer
 
-                For cpt = 0 To .lstIPV4NetworkTables.Items.Count - 1
+                For intIndex = 0 To .lstIPV4NetworkTables.Items.Count - 1
                     ' A header line is written whenever the group differs from the previous
                     ' row's, so the rows of a group must be contiguous or its header repeats.
-                    If x <> .lstIPV4NetworkTables.Items(cpt).Group.ToString Then
-                        x = .lstIPV4NetworkTables.Items(cpt).Group.ToString
-                        gName = gName & vbNewLine & "-----" & x & "-----" & vbNewLine
+                    If strGroup <> .lstIPV4NetworkTables.Items(intIndex).Group.ToString Then
+                        strGroup = .lstIPV4NetworkTables.Items(intIndex).Group.ToString
+                        strText = strText & vbNewLine & "-----" & strGroup & "-----" & vbNewLine
                     End If
 
                     ' SubItems(1) is the value column, so every row needs a second column.
-                    gName = gName & .lstIPV4NetworkTables.Items(cpt).Text & ": " & .lstIPV4NetworkTables.Items(cpt).SubItems(1).Text & vbNewLine
+                    strText = strText & .lstIPV4NetworkTables.Items(intIndex).Text & ": " & .lstIPV4NetworkTables.Items(intIndex).SubItems(1).Text & vbNewLine
 
                     Application.DoEvents()
 
@@ -57,7 +57,7 @@ Module modNetworkingInformation
                 WriteLogBlankLine()
                 WriteLogSectionHeader("Network IP V4 Route Table")
                 WriteLogDivider()
-                WriteToLog(gName, "")
+                WriteToLog(strText, "")
                 WriteLogBlankLine()
                 WriteLogSectionHeader("End of Network IP V4 Route Table")
                 WriteLogBlankLine()
@@ -99,17 +99,17 @@ ErrHandler:
             .lblNetworkAdaptersCount.Text = .lstNetworkAdapters.Groups.Count
 
             If ToLog Then
-                Dim gName As String = ""
-                Dim x As String = ""
-                Dim cpt As Integer
+                Dim strText As String = ""
+                Dim strGroup As String = ""
+                Dim intIndex As Integer
 
-                For cpt = 0 To .lstNetworkAdapters.Items.Count - 1
-                    If x <> .lstNetworkAdapters.Items(cpt).Group.ToString Then
-                        x = .lstNetworkAdapters.Items(cpt).Group.ToString
-                        gName = gName & vbNewLine & "-----" & x & "-----" & vbNewLine
+                For intIndex = 0 To .lstNetworkAdapters.Items.Count - 1
+                    If strGroup <> .lstNetworkAdapters.Items(intIndex).Group.ToString Then
+                        strGroup = .lstNetworkAdapters.Items(intIndex).Group.ToString
+                        strText = strText & vbNewLine & "-----" & strGroup & "-----" & vbNewLine
                     End If
 
-                    gName = gName & .lstNetworkAdapters.Items(cpt).Text & ": " & .lstNetworkAdapters.Items(cpt).SubItems(1).Text & vbNewLine
+                    strText = strText & .lstNetworkAdapters.Items(intIndex).Text & ": " & .lstNetworkAdapters.Items(intIndex).SubItems(1).Text & vbNewLine
 
                     Application.DoEvents()
 
@@ -120,7 +120,7 @@ ErrHandler:
                 WriteLogBlankLine()
                 WriteLogSectionHeader("Network Adapter Configuration")
                 WriteLogDivider()
-                WriteToLog(gName, "")
+                WriteToLog(strText, "")
                 WriteLogBlankLine()
                 WriteLogSectionHeader("End of Network Adapter Configuration")
                 WriteLogBlankLine()

@@ -29,19 +29,19 @@ Module modPhysicalMemoryInformation
             .lblMemoryPhysicalCount.Text = .lstMemoryPhysical.Groups.Count
 
             If ToLog Then
-                Dim gName As String = ""
-                Dim x As String = ""
-                Dim cpt As Integer
+                Dim strText As String = ""
+                Dim strGroup As String = ""
+                Dim intIndex As Integer
 
-                For cpt = 0 To .lstMemoryPhysical.Items.Count - 1
+                For intIndex = 0 To .lstMemoryPhysical.Items.Count - 1
                     ' A header line marks each change of group, so the rows of a group must be
                     ' contiguous.
-                    If x <> .lstMemoryPhysical.Items(cpt).Group.ToString Then
-                        x = .lstMemoryPhysical.Items(cpt).Group.ToString
-                        gName = gName & vbNewLine & "-----" & x & "-----" & vbNewLine
+                    If strGroup <> .lstMemoryPhysical.Items(intIndex).Group.ToString Then
+                        strGroup = .lstMemoryPhysical.Items(intIndex).Group.ToString
+                        strText = strText & vbNewLine & "-----" & strGroup & "-----" & vbNewLine
                     End If
 
-                    gName = gName & .lstMemoryPhysical.Items(cpt).Text & ": " & .lstMemoryPhysical.Items(cpt).SubItems(1).Text & vbNewLine
+                    strText = strText & .lstMemoryPhysical.Items(intIndex).Text & ": " & .lstMemoryPhysical.Items(intIndex).SubItems(1).Text & vbNewLine
 
                     Application.DoEvents()
 
@@ -52,7 +52,7 @@ Module modPhysicalMemoryInformation
                 WriteLogBlankLine()
                 WriteLogSectionHeader("Physical Memory Information")
                 WriteLogDivider()
-                WriteToLog(gName, "")
+                WriteToLog(strText, "")
                 WriteLogBlankLine()
                 WriteLogSectionHeader("End of Physical Memory Information")
                 WriteLogBlankLine()

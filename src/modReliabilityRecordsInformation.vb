@@ -6,12 +6,12 @@ Module modReliabilityRecordsInformation
     ''' </summary>
     Public Sub GetReliabilityRecordsInformationToLog(ByVal ToLog As Boolean)
         On Error GoTo GetReliabilityRecordsInformationToLog_Error
-        Dim strDateSet As Date
+        Dim dtmDateSet As Date
         Dim NumberOfDaysInt As Integer
-        Dim strCurrentDate As Date
+        Dim dtmCurrentDate As Date
         Dim strProgress As String
         Dim strQuery As String
-        strCurrentDate = Now
+        dtmCurrentDate = Now
 
         blnReliabilityRecordsCancelFlag = False
 
@@ -27,12 +27,12 @@ Module modReliabilityRecordsInformation
 
             ' With 7 days and a run at 14:30, this gives 14:30 seven days earlier. With 0 days it
             ' gives the current moment.
-            strDateSet = strCurrentDate.AddDays(-NumberOfDaysInt)
+            dtmDateSet = dtmCurrentDate.AddDays(-NumberOfDaysInt)
             ' Putting the short date string back into a Date drops the time part. The 7-day
             ' example becomes midnight seven days earlier, and 0 days becomes today's midnight.
-            strDateSet = strDateSet.ToShortDateString
+            dtmDateSet = dtmDateSet.ToShortDateString
             ' The cutoff goes in WMI's own datetime form, which no culture changes.
-            strQuery = "SELECT * FROM Win32_ReliabilityRecords Where TimeGenerated >= '" & System.Management.ManagementDateTimeConverter.ToDmtfDateTime(strDateSet) & "'"
+            strQuery = "SELECT * FROM Win32_ReliabilityRecords Where TimeGenerated >= '" & System.Management.ManagementDateTimeConverter.ToDmtfDateTime(dtmDateSet) & "'"
 
             ' A full WQL SELECT is passed here, where the other routines pass only a class name.
             ManagementInfoToListView(strQuery, .lstReliabilityRecords, True, 200, 2000, blnReliabilityRecordsCancelFlag, .lblReliabilityRecordsCount)

@@ -11,8 +11,8 @@ Module modSpecialFoldersInformation
         Dim viewType As Integer = 1
         Dim knownFolderItem As KnownFolders.KnownFolder
         Dim lview As ListView = Windows_Environment_Assessment_Standard.lstSpecialFolders
-        Dim ColumnOneTextLength As Integer = 200
-        Dim ColumnTwoTextLength As Integer = 2000
+        Dim ColumnOneWidth As Integer = 200
+        Dim ColumnTwoWidth As Integer = 2000
         Dim tempItemForLogName As String = ""
         Dim tempItemForLogDisplayName As String = ""
         Dim tempItemForLogLegacyDisplayName As String = ""
@@ -29,8 +29,8 @@ Module modSpecialFoldersInformation
                 .Items.Clear()
                 .Groups.Clear()
                 .Columns.Clear()
-                .Columns.Add("Name", ColumnOneTextLength)
-                .Columns.Add("Value", ColumnTwoTextLength)
+                .Columns.Add("Name", ColumnOneWidth)
+                .Columns.Add("Value", ColumnTwoWidth)
                 .Visible = False
                 .SuspendLayout()
             End With

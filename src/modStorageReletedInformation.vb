@@ -357,8 +357,8 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
         Dim strDescription As String = ""
         Dim strDeviceID As String = ""
         Dim strSize As String = ""
-        Dim sinSize As Double = 0
-        Dim sinFreeSpace As Double = 0
+        Dim dblSize As Double = 0
+        Dim dblFreeSpace As Double = 0
         Dim sinFreeSpacePercent As Single = 0
         Dim strMediaType As String = ""
         Dim strMediaTypeValue As String = ""
@@ -379,7 +379,7 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
         Dim oDrives As System.Management.ManagementObjectSearcher
         Dim queryitem As ManagementObject
         Dim strQuery As String
-        Dim strQueryType As Integer
+        Dim intQueryType As Integer
         Dim strWebBrowserHTML As String
         modCommonCode.blnStoragePhysicalInformationCancelFlag = False
         With Windows_Environment_Assessment_Standard
@@ -422,11 +422,11 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
         strWebBrowserHTML = strWebBrowserHTML & "<TH>Drive</TH><TH>Volume Name</TH><TH>File System<TH>Provider</TH><TH>Free Space</TH><TH>Total Size</TH>"
         ' Pass 1 reads local logical disks and skips DriveType 4 (network). Pass 2 reads mapped
         ' network drives, so a mapped drive is listed once.
-        For strQueryType = 1 To 2
+        For intQueryType = 1 To 2
             ' A cancel only exits the loops. The HTML, list, log footer and buttons below are
             ' still finished with whatever was collected.
             If modCommonCode.blnStoragePhysicalInformationCancelFlag = True Then Exit For
-            Select Case strQueryType
+            Select Case intQueryType
                 Case Is = 1
                     ' Uses WQL, the query language of the management queries.
                     strQuery = "SELECT * FROM Win32_LogicalDisk Where DriveType <> 4"
@@ -443,8 +443,8 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                 strDeviceID = ""
                 strDriveType = ""
                 strFileSystem = ""
-                sinSize = 0
-                sinFreeSpace = 0
+                dblSize = 0
+                dblFreeSpace = 0
                 sinFreeSpacePercent = 0
                 strMediaType = ""
                 strMediaTypeValue = ""
@@ -457,7 +457,7 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                 strVolumeSerialNumber = ""
                 strName = queryitem("Caption")
                 strCompressed = queryitem("Compressed")
-                Select Case strQueryType
+                Select Case intQueryType
                     Case Is = 1
                         strDescription = queryitem("Description")
                     Case Is = 2
@@ -488,7 +488,7 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
 
                 ' Multiplying by 1 forces a numeric conversion of the WMI value into the Double.
                 ' If the read fails, the value stays at 0 from the reset.
-                sinFreeSpace = queryitem("FreeSpace") * 1
+                dblFreeSpace = queryitem("FreeSpace") * 1
                 ' Codes not listed here leave the media type empty.
                 Select Case queryitem("MediaType")
                     Case Is = 0
@@ -507,7 +507,7 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                 strMediaType = strMediaTypeValue
                 strProviderName = queryitem("ProviderName")
                 ' A Double holds any disk's byte count exactly.
-                sinSize = queryitem("Size") * 1
+                dblSize = queryitem("Size") * 1
 
                 strSupportsDiskQuotas = queryitem("SupportsDiskQuotas")
                 strSupportsFileBasedCompression = queryitem("SupportsFileBasedCompression")
@@ -518,12 +518,12 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                 ' When VolumeName is null, the description in brackets is shown instead, for
                 ' example "(Network Connection)" for mapped drives.
                 If IsNothing(strVolumeName) Then strVolumeName = "(" & strDescription & ")"
-                If IsNumeric(sinFreeSpace) = False Then sinFreeSpace = 0
-                If IsNumeric(sinSize) = False Then sinSize = 0
-                If sinSize > 0 Then
+                If IsNumeric(dblFreeSpace) = False Then dblFreeSpace = 0
+                If IsNumeric(dblSize) = False Then dblSize = 0
+                If dblSize > 0 Then
                     ' Fix truncates toward zero. For example, 120 free of 500 gives 24, and 0.9%
                     ' free gives 0.
-                    sinFreeSpacePercent = Fix(sinFreeSpace / sinSize * 100)
+                    sinFreeSpacePercent = Fix(dblFreeSpace / dblSize * 100)
                 Else
                     sinFreeSpacePercent = 0
                 End If
@@ -536,7 +536,7 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                 ' free cell has width 24% and is labelled 24%.
                 strPercentFreeHTML = strPercentFreeHTML & "<Table width=100%><TR><TD style='COLOR: #ffffff; PADDING-BOTTOM: 0px; TEXT-ALIGN: center; PADDING-TOP: 0px; PADDING-LEFT: 0px; MARGIN: 0px; PADDING-RIGHT: 0px; BACKGROUND-COLOR: blue;width: " & 99 - sinFreeSpacePercent & "%;'>" & 100 - sinFreeSpacePercent & "<B>%</B>&nbsp;</TD>"
                 strPercentFreeHTML = strPercentFreeHTML & "<TD style='COLOR: #ffffff; PADDING-BOTTOM: 0px; TEXT-ALIGN: center; PADDING-TOP: 0px; PADDING-LEFT: 0px; MARGIN: 0px; PADDING-RIGHT: 0px; BACKGROUND-COLOR: green;width: " & sinFreeSpacePercent & "%;'>" & sinFreeSpacePercent & "<B>%</B>&nbsp;</TD></TR></TABLE></div>"
-                strWebBrowserHTML = strWebBrowserHTML & "<TR><TD Align=Center> " & strName & "&nbsp;</TD>" & "<TD Align=Center> " & strVolumeName & "&nbsp;</TD>" & "<TD Align=Center>" & strFileSystem & "&nbsp;</TD>" & "<TD Align=Center>" & strProviderName & "&nbsp;</TD>" & "<TD Align=Center>" & FormatNumber(sinFreeSpace, 0) & " (" & modCommonCode.ConvertMemorySize(sinFreeSpace) & ")" & "&nbsp;</TD>" & "<TD Align=Center>" & FormatNumber(sinSize, 0) & " (" & modCommonCode.ConvertMemorySize(sinSize) & ")" & "&nbsp;</TD></TR>"
+                strWebBrowserHTML = strWebBrowserHTML & "<TR><TD Align=Center> " & strName & "&nbsp;</TD>" & "<TD Align=Center> " & strVolumeName & "&nbsp;</TD>" & "<TD Align=Center>" & strFileSystem & "&nbsp;</TD>" & "<TD Align=Center>" & strProviderName & "&nbsp;</TD>" & "<TD Align=Center>" & FormatNumber(dblFreeSpace, 0) & " (" & modCommonCode.ConvertMemorySize(dblFreeSpace) & ")" & "&nbsp;</TD>" & "<TD Align=Center>" & FormatNumber(dblSize, 0) & " (" & modCommonCode.ConvertMemorySize(dblSize) & ")" & "&nbsp;</TD></TR>"
                 ' A percentage of 0 covers zero size, no free space and less than 1% free. In all
                 ' these cases a blank row replaces the bar.
                 If sinFreeSpacePercent <> 0 Then
@@ -554,8 +554,8 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                             "Device ID: " & strDeviceID & vbCrLf &
                             "Drive Type: " & strDriveType & vbCrLf &
                             "File System: " & strFileSystem & vbCrLf &
-                            "Size: " & FormatNumber(sinSize, 0) & " (" & modCommonCode.ConvertMemorySize(sinSize) & ")" & vbCrLf &
-                            "Free Space: " & FormatNumber(sinFreeSpace, 0) & " (" & modCommonCode.ConvertMemorySize(sinFreeSpace) & ")" & vbCrLf &
+                            "Size: " & FormatNumber(dblSize, 0) & " (" & modCommonCode.ConvertMemorySize(dblSize) & ")" & vbCrLf &
+                            "Free Space: " & FormatNumber(dblFreeSpace, 0) & " (" & modCommonCode.ConvertMemorySize(dblFreeSpace) & ")" & vbCrLf &
                             "% Free Space: " & sinFreeSpacePercent & vbCrLf &
                             "Media Type: " & strMediaType & vbCrLf &
                             "Provider Name: " & strProviderName & vbCrLf &
@@ -575,8 +575,8 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                         modCommonCode.WriteToLog("Device ID: " & strDeviceID, "")
                         modCommonCode.WriteToLog("Drive Type: " & strDriveType, "")
                         modCommonCode.WriteToLog("File System: " & strFileSystem, "")
-                        modCommonCode.WriteToLog("Size: " & FormatNumber(sinSize, 0) & " (" & modCommonCode.ConvertMemorySize(sinSize) & ")", "")
-                        modCommonCode.WriteToLog("Free Space: " & FormatNumber(sinFreeSpace, 0) & " (" & modCommonCode.ConvertMemorySize(sinFreeSpace) & ")", "")
+                        modCommonCode.WriteToLog("Size: " & FormatNumber(dblSize, 0) & " (" & modCommonCode.ConvertMemorySize(dblSize) & ")", "")
+                        modCommonCode.WriteToLog("Free Space: " & FormatNumber(dblFreeSpace, 0) & " (" & modCommonCode.ConvertMemorySize(dblFreeSpace) & ")", "")
                         modCommonCode.WriteToLog("% Free Space: " & sinFreeSpacePercent, "")
                         modCommonCode.WriteToLog("Media Type: " & strMediaType, "")
                         modCommonCode.WriteToLog("Provider Name: " & strProviderName, "")
@@ -638,13 +638,13 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                     lstItem.Text = "Size"
                     ' The list shows raw byte counts. The chart and log also show the converted
                     ' size.
-                    lstItem.SubItems.Add(FormatNumber(sinSize, 0))
+                    lstItem.SubItems.Add(FormatNumber(dblSize, 0))
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "Free Sapce"
-                    lstItem.SubItems.Add(FormatNumber(sinFreeSpace, 0))
+                    lstItem.SubItems.Add(FormatNumber(dblFreeSpace, 0))
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
