@@ -35,7 +35,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
         ' The clock label is rewritten on every tick, so it can never be more current than the
         ' timer interval.
-        lblCurrentDateTime.Text = "Current Date/Time: " & System.DateTime.Now.ToLongDateString.ToString & "  " & System.DateTime.Now.ToLongTimeString
+        lblCurrentDateTime.Text = "Current Date/Time: " & System.DateTime.Now.ToLongDateString & "  " & System.DateTime.Now.ToLongTimeString
 
         ' The multi-line tabs option is locked while UpdateProcessIsRunning is True. It comes back
         ' on the first tick after the flag clears.
@@ -335,17 +335,16 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Select Case trkbarGraphUpdateSpeed.Value
             Case 1
                 ' Each step divides the graph width, so a wider picture box covers more time. At a
-                ' width of 600, positions 1 to 4 give 300, 150, 60 and 30. The value passes
-                ' through a string and back to Integer, and CInt rounds halves to even, so a width
-                ' of 601 at position 1 gives 300. A trackbar value outside 1 to 4 matches no case,
+                ' width of 600, positions 1 to 4 give 300, 150, 60 and 30. CInt rounds halves to
+                ' even, so a width of 601 at position 1 gives 300. A trackbar value outside 1 to 4 matches no case,
                 ' and the scale stays at 0 on this tick.
-                intGraphScale = CInt(picCPUUsage.Width / 2).ToString
+                intGraphScale = CInt(picCPUUsage.Width / 2)
             Case 2
-                intGraphScale = CInt(picCPUUsage.Width / 4).ToString
+                intGraphScale = CInt(picCPUUsage.Width / 4)
             Case 3
-                intGraphScale = CInt(picCPUUsage.Width / 10).ToString
+                intGraphScale = CInt(picCPUUsage.Width / 10)
             Case 4
-                intGraphScale = CInt(picCPUUsage.Width / 20).ToString
+                intGraphScale = CInt(picCPUUsage.Width / 20)
         End Select
 
         ' Values under 60 are shown only in seconds. Zero, from an unmatched trackbar position,
@@ -596,7 +595,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
             ' last hit. Typing more characters searches again from that hit, which lets a longer
             ' entry still match the same place. If nothing matches, the selection is left where it
             ' was.
-            intStartAt = Int(rtbShowResults.SelectionStart)
+            intStartAt = rtbShowResults.SelectionStart
         End If
 
         strSearchFor = txtSearchForText.Text

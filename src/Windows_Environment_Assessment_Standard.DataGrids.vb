@@ -52,7 +52,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
             For Counter1 = 0 To FieldsToAdd.Count - 1
                 ' Titles are compared after trimming and ignoring case, so "Name" and "name " make
                 ' one column, headed by the first spelling met.
-                If UCase(FieldsToAdd(Counter1).ToString) = UCase(ITEM_COMPARE) Then FieldFound = True
+                If UCase(FieldsToAdd(Counter1)) = UCase(ITEM_COMPARE) Then FieldFound = True
             Next Counter1
             If FieldFound = False Then FieldsToAdd = FieldsToAdd.Concat({ITEM_COMPARE}).ToArray
         Next Counter
@@ -60,8 +60,8 @@ Partial Public Class Windows_Environment_Assessment_Standard
         FieldsToAdd = FieldsToAdd.Concat({"Item #"}).ToArray
         Dim listOfFields As String = ""
         For Counter = 0 To FieldsToAdd.Length - 1
-            listOfFields = listOfFields & Counter.ToString & " - " & FieldsToAdd(Counter).ToString & vbCrLf
-            DataGridDestination.Columns.Add(FieldsToAdd(Counter).ToString(), FieldsToAdd(Counter).ToString())
+            listOfFields = listOfFields & Counter.ToString & " - " & FieldsToAdd(Counter) & vbCrLf
+            DataGridDestination.Columns.Add(FieldsToAdd(Counter), FieldsToAdd(Counter))
         Next Counter
         'Track where the row changes
         Dim ConfirmedNewRow As Boolean

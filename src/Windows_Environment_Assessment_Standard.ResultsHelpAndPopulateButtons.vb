@@ -31,7 +31,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
         ' Label texts are copied as they stand with no caption added, so each label must already
         ' carry its own caption. Only the date, language, OS and WMI lines get captions here.
-        StringToCopy = "The Computer System's Information" & ControlChars.CrLf & "Current Date/Time: " & Date.Now.ToLongDateString & "  " & Date.Now.ToLongTimeString & ControlChars.CrLf & lblCurrentUser.Text & ControlChars.CrLf & lblComputerName.Text & ControlChars.CrLf & lblProcessor.Text & ControlChars.CrLf & lblComputerVideoAdapter.Text & ControlChars.CrLf & lblDisplayResolution.Text & ControlChars.CrLf & lblIPAddress.Text & ControlChars.CrLf & lblCDriveSpace.Text & ControlChars.CrLf & "Computer Language: " & CultureInfo.CurrentCulture.DisplayName & ControlChars.CrLf & "Operating System Version: " & My.Computer.Info.OSFullName.ToString & " - " & objWMI.OSVersion & " - " & OsArchitecture & ControlChars.CrLf
+        StringToCopy = "The Computer System's Information" & ControlChars.CrLf & "Current Date/Time: " & Date.Now.ToLongDateString & "  " & Date.Now.ToLongTimeString & ControlChars.CrLf & lblCurrentUser.Text & ControlChars.CrLf & lblComputerName.Text & ControlChars.CrLf & lblProcessor.Text & ControlChars.CrLf & lblComputerVideoAdapter.Text & ControlChars.CrLf & lblDisplayResolution.Text & ControlChars.CrLf & lblIPAddress.Text & ControlChars.CrLf & lblCDriveSpace.Text & ControlChars.CrLf & "Computer Language: " & CultureInfo.CurrentCulture.DisplayName & ControlChars.CrLf & "Operating System Version: " & My.Computer.Info.OSFullName & " - " & objWMI.OSVersion & " - " & OsArchitecture & ControlChars.CrLf
 
         With objWMI
             ' Both dates must be DMTF datetime strings. ManagementDateTimeConverter.ToDateTime
@@ -183,13 +183,13 @@ DisplayResultsError:
         ' Select does; when there is none Find returns -1, Select fails and is skipped, and the
         ' selection stays where it was.
         On Error Resume Next
-        Dim intStartPosition As Integer = Int(rtbShowResults.SelectionStart + 1)
+        Dim intStartPosition As Integer = rtbShowResults.SelectionStart + 1
         Dim strStringToSearch As String = txtSearchForText.Text
 
         If chkSearchWholeWords.Checked = True Then
-            rtbShowResults.Select(rtbShowResults.Find(strStringToSearch.ToString, intStartPosition, RichTextBoxFinds.WholeWord), strStringToSearch.Length)
+            rtbShowResults.Select(rtbShowResults.Find(strStringToSearch, intStartPosition, RichTextBoxFinds.WholeWord), strStringToSearch.Length)
         Else
-            rtbShowResults.Select(rtbShowResults.Find(strStringToSearch.ToString, intStartPosition, RichTextBoxFinds.None), strStringToSearch.Length)
+            rtbShowResults.Select(rtbShowResults.Find(strStringToSearch, intStartPosition, RichTextBoxFinds.None), strStringToSearch.Length)
         End If
     End Sub
 

@@ -56,11 +56,11 @@ Partial Public Class Windows_Environment_Assessment_Standard
     End Sub
 
     Private Sub ApplicationStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInformationTabsApplicationStatus.Click
-        tabCtlInformation.SelectTab(CType(tabApplicationStatus, TabPage))
+        tabCtlInformation.SelectTab(tabApplicationStatus)
     End Sub
 
     Private Sub AudioDevices_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInformationTabsHardwareAudioDevices.Click
-        tabCtlInformation.SelectTab(CType(tabAudioDevices, TabPage))
+        tabCtlInformation.SelectTab(tabAudioDevices)
     End Sub
 
     Private Sub BitLockerEncryption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolsControlPanelBitLockerEncryption.Click

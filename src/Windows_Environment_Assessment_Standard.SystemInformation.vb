@@ -80,7 +80,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
             strBitVersion = "64-bit"
         End If
         lblComputerLanguage.Text = "Operating System UI Language: " & System.Globalization.CultureInfo.CurrentCulture.DisplayName
-        lblWindowsVersion.Text = "Operating System Version: " & My.Computer.Info.OSFullName.ToString & " - " & myWMI.OSVersion & " - " & strBitVersion
+        lblWindowsVersion.Text = "Operating System Version: " & My.Computer.Info.OSFullName & " - " & myWMI.OSVersion & " - " & strBitVersion
 
         lblCurrentDateTime.Text = "Current Date/Time: " & DateTime.Now.ToLongDateString & "  " & DateTime.Now.ToLongTimeString
 

@@ -512,7 +512,7 @@ converterror:
                                             ' NUL characters become spaces before trimming;
                                             ' elements are joined by single spaces, not ";", and
                                             ' the value ends with a trailing space.
-                                            flat += Trim(value.ToString.Replace(Microsoft.VisualBasic.ChrW(0), " "c)) & " "
+                                            flat += Trim(value.Replace(Microsoft.VisualBasic.ChrW(0), " "c)) & " "
                                         Next
                                         lviProperty.SubItems.Add(flat)
 
@@ -993,7 +993,7 @@ errorhandler:
 
         ' Integer8 counts 100-nanosecond ticks, so dividing by 600,000,000 (60 s × 10,000,000
         ' ticks) gives minutes, and lngBias minutes are then taken away.
-        dtmDate = (CDbl(lngHigh) * CDbl(2 ^ 32) + lngLow) / CDbl(600000000) - lngAdjust
+        dtmDate = (CDbl(lngHigh) * 2 ^ 32 + lngLow) / CDbl(600000000) - lngAdjust
 
         ' Minutes to days, the unit Date.FromOADate expects.
         dtmDate = dtmDate / 60 / 24
@@ -1131,7 +1131,7 @@ errorhandler:
         Dim LogWMIInfo As New WMI
 
         WriteToLog("")
-        WriteToLog("Operating System Version: " & My.Computer.Info.OSFullName.ToString & " - " & LogWMIInfo.OSVersion.ToString & " - " & strBits)
+        WriteToLog("Operating System Version: " & My.Computer.Info.OSFullName & " - " & LogWMIInfo.OSVersion.ToString & " - " & strBits)
         WriteToLog("Computer Name: " & My.Computer.Name.ToString)
         WriteToLog("Computer Language: " & Globalization.CultureInfo.CurrentCulture.DisplayName)
         WriteToLog("Current Date/Time: " & Date.Now.ToLongDateString & "  " & Date.Now.ToLongTimeString)
@@ -1169,7 +1169,7 @@ errorhandler:
         ' ConvertMemorySize takes a Single, so the ULong byte count is converted on the way in.
         Dim strMemDetails As String = ConvertMemorySize(My.Computer.Info.TotalPhysicalMemory)
 
-        WriteToLog("Memory: " & strMemDetails.ToString & " RAM")
+        WriteToLog("Memory: " & strMemDetails & " RAM")
         WriteToLog("")
 
         Dim objWMIService As New ManagementObjectSearcher("root\CIMV2", "SELECT * FROM Win32_VideoController")

@@ -87,11 +87,11 @@ Module modFileAssociationsInformation
             strActionsCommandsListLine = ""
             strActionsCommandLine = ""
 
-            rkRegistryKey = ClassesRootKey.OpenSubKey(strClassesSubKey.ToString)
+            rkRegistryKey = ClassesRootKey.OpenSubKey(strClassesSubKey)
 
             If rkRegistryKey IsNot Nothing Then
 
-                strClassName = strClassesSubKey.ToString
+                strClassName = strClassesSubKey
 
 
                 ' Only names starting with a dot, that is file extensions, are listed. ProgID and
@@ -142,7 +142,7 @@ Module modFileAssociationsInformation
                         For Each strCommandsSubKey As String In ShellKey.GetSubKeyNames()
                             ' Example: for ".txt" with default "txtfile", the open command is read
                             ' from txtfile\Shell\open\Command.
-                            strKeyPathProgIDAction = strDefaultValue & "\Shell\" & strCommandsSubKey.ToString & "\Command\"
+                            strKeyPathProgIDAction = strDefaultValue & "\Shell\" & strCommandsSubKey & "\Command\"
 
                             If Classes.OpenSubKey(strKeyPathProgIDAction) IsNot Nothing Then
                                 ' Emptied first: a Command key with no value leaves it empty
@@ -152,21 +152,21 @@ Module modFileAssociationsInformation
                                 ' The first verb starts the lists; each later verb is appended
                                 ' after a line feed.
                                 If strActionsCommandsList = "" Then
-                                    strActionsCommandsList = strCommandsSubKey.ToString
+                                    strActionsCommandsList = strCommandsSubKey
                                     strCommandsList = strActionsCommands1
                                     ' The verb is upper-cased, e.g. "OPEN  -  notepad.exe %1".
-                                    strActionsCommandLine = UCase(strCommandsSubKey.ToString) & "  -  " & strActionsCommands1
+                                    strActionsCommandLine = UCase(strCommandsSubKey) & "  -  " & strActionsCommands1
                                     strActionsCommands.Add(strActionsCommandLine)
                                     If ToLog = True Then
                                         strActionsCommandsListLine = strActionsCommandsList & " - " & strCommandsList
                                     End If
                                 Else
-                                    strActionsCommandsList = strActionsCommandsList & vbLf & strCommandsSubKey.ToString
+                                    strActionsCommandsList = strActionsCommandsList & vbLf & strCommandsSubKey
                                     strCommandsList = strCommandsList & vbLf & strActionsCommands1
-                                    strActionsCommandLine = UCase(strCommandsSubKey.ToString) & "  -  " & strActionsCommands1
+                                    strActionsCommandLine = UCase(strCommandsSubKey) & "  -  " & strActionsCommands1
                                     strActionsCommands.Add(strActionsCommandLine)
                                     If ToLog = True Then
-                                        strActionsCommandsListLine = strActionsCommandsListLine & vbLf & strCommandsSubKey.ToString & " - " & strActionsCommands1
+                                        strActionsCommandsListLine = strActionsCommandsListLine & vbLf & strCommandsSubKey & " - " & strActionsCommands1
                                     End If
                                 End If
 

@@ -119,8 +119,8 @@ Module modInstalledApplications
                             RegistryKeyName = ReverseString(Left(ReverseString(SubKey.Name), InStr(ReverseString(SubKey.Name), "\") - 1))
 
                         Catch ex As Exception
-                            DisplayName = ReverseString("-".ToString)
-                            RegistryKeyName = "-".ToString
+                            DisplayName = ReverseString("-")
+                            RegistryKeyName = "-"
 
 
                         End Try
@@ -130,26 +130,26 @@ Module modInstalledApplications
                         ' absent fields are stored as "-" rather than left empty.
                         Try : Publisher = SubKey.GetValue("Publisher").ToString()
                         Catch ex As Exception
-                            Publisher = "-".ToString
+                            Publisher = "-"
 
                         End Try
 
                         Try : InstalledDate = SubKey.GetValue("InstallDate").ToString()
                         Catch ex As Exception
-                            InstalledDate = "-".ToString
+                            InstalledDate = "-"
 
                         End Try
 
                         Try : InstalledVersion = SubKey.GetValue("DisplayVersion").ToString()
                         Catch ex As Exception
-                            InstalledVersion = "-".ToString
+                            InstalledVersion = "-"
 
                         End Try
 
 
                         Try : UnInstallString = SubKey.GetValue("UninstallString").ToString()
                         Catch ex As Exception
-                            UnInstallString = "-".ToString
+                            UnInstallString = "-"
 
                         End Try
 
@@ -162,13 +162,13 @@ Module modInstalledApplications
 
                         ' Embedded null characters become spaces, and Trim then drops any at
                         ' the ends, e.g. "1.0" & ChrW(0) is stored as "1.0".
-                        AppToAdd.DisplayName = Trim(DisplayName.ToString.Replace(ChrW(0), " "))
-                        AppToAdd.RegistryKeyName = Trim(RegistryKeyName.ToString.Replace(ChrW(0), " "))
-                        AppToAdd.InstalledVersion = Trim(InstalledVersion.ToString.Replace(ChrW(0), " "))
-                        AppToAdd.Publisher = Trim(Publisher.ToString.Replace(ChrW(0), " "))
-                        AppToAdd.InstalledDate = Trim(InstalledDate.ToString.Replace(ChrW(0), " "))
-                        AppToAdd.UnInstallString = Trim(UnInstallString.ToString.Replace(ChrW(0), " "))
-                        AppToAdd.OriginalRegistryKey = Trim(OriginalRegistryKey.ToString.Replace(ChrW(0), " "))
+                        AppToAdd.DisplayName = Trim(DisplayName.Replace(ChrW(0), " "))
+                        AppToAdd.RegistryKeyName = Trim(RegistryKeyName.Replace(ChrW(0), " "))
+                        AppToAdd.InstalledVersion = Trim(InstalledVersion.Replace(ChrW(0), " "))
+                        AppToAdd.Publisher = Trim(Publisher.Replace(ChrW(0), " "))
+                        AppToAdd.InstalledDate = Trim(InstalledDate.Replace(ChrW(0), " "))
+                        AppToAdd.UnInstallString = Trim(UnInstallString.Replace(ChrW(0), " "))
+                        AppToAdd.OriginalRegistryKey = Trim(OriginalRegistryKey.Replace(ChrW(0), " "))
 
 
                         StartInstalledAppsList(ItemCount) = AppToAdd

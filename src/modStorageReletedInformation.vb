@@ -143,7 +143,7 @@ GetStorageInformationToLog_Error:
             strDiskDrive = Diskqueryitem("Caption").ToString
             ' FormatNumber with 0 decimals adds the current culture's thousands separators, for
             ' example 256060514304 becomes "256,060,514,304".
-            strDiskDriveSize = (FormatNumber(Diskqueryitem("Size"), 0)).ToString
+            strDiskDriveSize = FormatNumber(Diskqueryitem("Size"), 0)
             ' Win32_DiskDrive DeviceID values contain backslashes, and WQL string literals need
             ' each one doubled. For example, \\.\PHYSICALDRIVE0 must be written as
             ' \\\\.\\PHYSICALDRIVE0 inside the ASSOCIATORS OF path, or the query matches no
@@ -162,7 +162,7 @@ GetStorageInformationToLog_Error:
             ' nothing and does not raise itemCount.
             For Each Partitionqueryitem In PartitionSearch.Get
                 strPartitionName = Partitionqueryitem("DeviceID").ToString
-                strPartitionSize = (FormatNumber(Partitionqueryitem("Size"), 0)).ToString
+                strPartitionSize = FormatNumber(Partitionqueryitem("Size"), 0)
                 strBootable = Partitionqueryitem("Bootable").ToString
                 strBootPartition = Partitionqueryitem("BootPartition").ToString
                 strPrimaryPartition = Partitionqueryitem("PrimaryPartition").ToString
@@ -178,7 +178,7 @@ GetStorageInformationToLog_Error:
                 ' maps to none, both values stay empty but the partition is still listed.
                 For Each Logicalqueryitem In LogicalSearch.Get
                     strLogicalDisk = Logicalqueryitem("DeviceID").ToString
-                    strLogicalDiskSize = (FormatNumber(Logicalqueryitem("Size"), 0)).ToString
+                    strLogicalDiskSize = FormatNumber(Logicalqueryitem("Size"), 0)
                 Next
 
                 ' itemCount counts partitions across all disks. It prefixes the group key, so two
@@ -657,49 +657,49 @@ GetStorageLogicalToPhysicalMappingInformationToLog_Error:
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "Media Type"
-                    lstItem.SubItems.Add(CStr(strMediaType))
+                    lstItem.SubItems.Add(strMediaType)
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "Provider Name"
-                    lstItem.SubItems.Add(CStr(strProviderName))
+                    lstItem.SubItems.Add(strProviderName)
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "Supports Disk Quotas"
-                    lstItem.SubItems.Add(CStr(strSupportsDiskQuotas))
+                    lstItem.SubItems.Add(strSupportsDiskQuotas)
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "Supports File Based Compression"
-                    lstItem.SubItems.Add(CStr(strSupportsFileBasedCompression))
+                    lstItem.SubItems.Add(strSupportsFileBasedCompression)
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "System Name"
-                    lstItem.SubItems.Add(CStr(strSystemName))
+                    lstItem.SubItems.Add(strSystemName)
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "Volume Dirty"
-                    lstItem.SubItems.Add(CStr(strVolumeDirty))
+                    lstItem.SubItems.Add(strVolumeDirty)
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "Volume Name"
-                    lstItem.SubItems.Add(CStr(strVolumeName))
+                    lstItem.SubItems.Add(strVolumeName)
                     .Items.Add(lstItem)
 
                     lstItem = New System.Windows.Forms.ListViewItem(lstGroup)
                     modStorageReletedInformation.ListItemColor(lstItem, lstStoragePhysicalInformation)
                     lstItem.Text = "Volume Serial Number"
-                    lstItem.SubItems.Add(CStr(strVolumeSerialNumber))
+                    lstItem.SubItems.Add(strVolumeSerialNumber)
                     .Items.Add(lstItem)
 
                 End With
