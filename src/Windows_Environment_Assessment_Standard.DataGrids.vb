@@ -20,7 +20,6 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Dim ITEM_COMPARE As String = ""
         Dim ITEM_DATA As String = ""
 
-        Dim DataGridDefault As New DataGridView
         Dim Counter As Integer
         Dim ItemsOnRow() As String
 
@@ -28,18 +27,17 @@ Partial Public Class Windows_Environment_Assessment_Standard
         ' titles plus the Item # column. More would index past the array.
         Dim FieldValues(100) As String
 
-        DataGridDefault = DataGridDestination
         ' Rows and columns are cleared, so a grid filled again holds one set of columns.
-        DataGridDefault.Rows.Clear()
-        DataGridDefault.Columns.Clear()
+        DataGridDestination.Rows.Clear()
+        DataGridDestination.Columns.Clear()
         ' Layout stays suspended until ResumeLayout below, so the grid is not laid out again for
         ' every added row.
-        DataGridDefault.SuspendLayout()
+        DataGridDestination.SuspendLayout()
         ' Column auto-sizing is set to None while rows go in and to AllCells once they are all
         ' added.
-        ResizeDataGridViewColumns(DataGridDefault, DataGridViewAutoSizeColumnMode.None)
+        ResizeDataGridViewColumns(DataGridDestination, DataGridViewAutoSizeColumnMode.None)
         'Prevent resizing or sorting during the process (WHILE ADDING ROWS)
-        DataGridDefault.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+        DataGridDestination.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
         'Initialize the row fields defined on the data grid (and prevent resorting)
         Dim FieldsToAdd() As String
 
@@ -58,9 +56,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Next Counter
         ' Item # is always the last column, after every title taken from the ListView.
         FieldsToAdd = FieldsToAdd.Concat({"Item #"}).ToArray
-        Dim listOfFields As String = ""
         For Counter = 0 To FieldsToAdd.Length - 1
-            listOfFields = listOfFields & Counter.ToString & " - " & FieldsToAdd(Counter) & vbCrLf
             DataGridDestination.Columns.Add(FieldsToAdd(Counter), FieldsToAdd(Counter))
         Next Counter
         'Track where the row changes
@@ -96,7 +92,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
                 If ItemsOnRow.Count > 0 And RowHasData = True Then
                     ' Since the Item # slot is set for every item read, this test holds back only
                     ' the empty flush made when the very first item arrives.
-                    DataGridDefault.Rows.Add(ItemsOnRow)
+                    DataGridDestination.Rows.Add(ItemsOnRow)
                 End If
                 'CLEAR the ROW for the NEWEST ITEM
                 ItemsOnRow = {}
@@ -118,7 +114,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
             ' the item is read. For example, with RowCount at 3 the row being built gets "4".
             ' Because this slot is filled for every item, no group that has items ever counts as
             ' blank.
-            FieldValues(FieldsToAdd.Count - 1) = (DataGridDefault.RowCount + 1).ToString
+            FieldValues(FieldsToAdd.Count - 1) = (DataGridDestination.RowCount + 1).ToString
         Next Counter
         'Handle last line
         For Counter = 0 To FieldsToAdd.Count - 1
@@ -126,11 +122,11 @@ Partial Public Class Windows_Environment_Assessment_Standard
         Next Counter
         ' The last group never meets a following group change, so its row is added here, after the
         ' loop; an empty list has no group and adds none.
-        If listViewSource.Items.Count > 0 Then DataGridDefault.Rows.Add(ItemsOnRow)
+        If listViewSource.Items.Count > 0 Then DataGridDestination.Rows.Add(ItemsOnRow)
         'Show the created data grid
-        DataGridDefault.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.DisplayedCells
-        ResizeDataGridViewColumns(DataGridDefault, DataGridViewAutoSizeColumnMode.AllCells)
-        DataGridDefault.ResumeLayout()
+        DataGridDestination.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.DisplayedCells
+        ResizeDataGridViewColumns(DataGridDestination, DataGridViewAutoSizeColumnMode.AllCells)
+        DataGridDestination.ResumeLayout()
 
         ' Lets the form repaint the filled grid before the caller continues.
         Application.DoEvents()

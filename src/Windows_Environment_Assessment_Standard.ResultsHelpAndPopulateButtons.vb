@@ -198,9 +198,7 @@ DisplayResultsError:
         ' The help number is the text after the last "p" in the button name. Reversing "btnHelp38"
         ' puts that "p" third, so Right takes 3 - 1 = 2 characters and gives 38. Every control in
         ' the Handles list must end in digits after "Help", or CInt throws.
-        Dim intButtonCounter As Integer = CInt(Microsoft.VisualBasic.Right(strButtonName, InStr(ReverseString(strButtonName), "p") - 1))
-
-        intHelpItem = intButtonCounter
+        intHelpItem = CInt(Microsoft.VisualBasic.Right(strButtonName, InStr(ReverseString(strButtonName), "p") - 1))
         ' intHelpItem is set before ShowDialog, so it holds this button's number while the dialog
         ' is open.
         frmHelp.ShowDialog()
@@ -233,11 +231,9 @@ DisplayResultsError:
             rtbShowResults.DeselectAll()
             rtbShowResults.LoadFile(OpenFileDialog.FileName, RichTextBoxStreamType.PlainText)
 
-            Dim ProblemrtbText As String
             ' Every NUL character in the loaded text becomes a space. Assigning Text back replaces
             ' the loaded content with this plain string, which is what the search then runs over.
-            ProblemrtbText = rtbShowResults.Text.Replace(Microsoft.VisualBasic.Chr(0), " "c)
-            rtbShowResults.Text = ProblemrtbText
+            rtbShowResults.Text = rtbShowResults.Text.Replace(Microsoft.VisualBasic.Chr(0), " "c)
 
             boxShowResults.Visible = True
             rtbShowResults.Visible = True

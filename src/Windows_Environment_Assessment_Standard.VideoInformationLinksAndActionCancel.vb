@@ -249,9 +249,7 @@ GetVideoInformationToLog_Error:
         WriteLogSectionHeader("Windows Profiles Present On Computer under C:\Users")
         ' GetDirectories lists only the top level and throws if the folder is missing or cannot be
         ' read; nothing here catches that.
-        Dim directories As String() = Directory.GetDirectories("C:\Users")
-
-        For Each strDirectory As String In directories
+        For Each strDirectory As String In Directory.GetDirectories("C:\Users")
             WriteToLog(strDirectory)
         Next
     End Sub

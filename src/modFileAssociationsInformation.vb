@@ -11,7 +11,6 @@ Module modFileAssociationsInformation
     ''' pass.
     ''' </summary>
     Public Sub GetFileAssociationsToLog(ToLog As Boolean)
-        Dim strClassesKey
         Dim intSI_FileAssociations As Integer
         On Error GoTo ErrorHandler
         ' 1 writes each item to the log as one block; 2 writes each field with its own log call.
@@ -66,9 +65,8 @@ Module modFileAssociationsInformation
         mlv_MainListView.Visible = False
         mlv_MainListView.SuspendLayout()
 
-        strClassesKey = ""
         ' An empty subkey name opens HKEY_CLASSES_ROOT itself.
-        Dim ClassesRootKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(strClassesKey)
+        Dim ClassesRootKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("")
 
         For Each strClassesSubKey As String In ClassesRootKey.GetSubKeyNames()
             ' The cancel flag is checked once per key. The DoEvents at the end of each pass is

@@ -78,11 +78,9 @@ Module modInstalledApplications
                 If MyRegkey Is Nothing Then Continue For
 
                 Dim SubKeyName As String
-                Dim SubKeyNames As String()
-                SubKeyNames = MyRegkey.GetSubKeyNames()
                 Dim SubKey As RegistryKey
 
-                For Each SubKeyName In SubKeyNames
+                For Each SubKeyName In MyRegkey.GetSubKeyNames()
                     If blnInstalledApplicationsCancelFlag Then Exit For
 
 
