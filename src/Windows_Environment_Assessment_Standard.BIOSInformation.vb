@@ -142,7 +142,7 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
         Catch ex As Exception
             MsgBox("An error has occurred in the BIOS panel." & vbCrLf & "The system returned the following information:" & vbCrLf & "Source : " & ex.Source & vbCrLf &
-                    "Description: " & ex.Message, CType(&H80040000, MsgBoxStyle), Application.ProductName)
+                    "Description: " & ex.Message, CType(vbObjectError, MsgBoxStyle), Application.ProductName)
         End Try
 
         'Finished coding listview, remove suspension, set to visible, and resume control.
