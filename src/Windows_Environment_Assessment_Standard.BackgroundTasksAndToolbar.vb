@@ -336,8 +336,8 @@ Partial Public Class Windows_Environment_Assessment_Standard
             Case 1
                 ' Each step divides the graph width, so a wider picture box covers more time. At a
                 ' width of 600, positions 1 to 4 give 300, 150, 60 and 30. CInt rounds halves to
-                ' even, so a width of 601 at position 1 gives 300. A trackbar value outside 1 to 4 matches no case,
-                ' and the scale stays at 0 on this tick.
+                ' even, so a width of 601 at position 1 gives 300. A trackbar value outside 1 to 4
+                ' matches no case, and the scale stays at 0 on this tick.
                 intGraphScale = CInt(picCPUUsage.Width / 2)
             Case 2
                 intGraphScale = CInt(picCPUUsage.Width / 4)

@@ -43,10 +43,9 @@ Partial Public Class Windows_Environment_Assessment_Standard
 
         StringToCopy = StringToCopy & lblOfficeVersion.Text & ControlChars.CrLf
 
-        ' Dividing by 1024 twice gives megabytes. CInt rounds to the nearest whole
-        ' number (halves to even), but Int below truncates. So a total of 8106.6 MB shows as 8107
-        ' here and 8106 under "Total Physical Memory", while 8,589,934,592 bytes shows 8192 on
-        ' both lines.
+        ' Dividing by 1024 twice gives megabytes. CInt rounds to the nearest whole number (halves
+        ' to even), but Int below truncates. So a total of 8106.6 MB shows as 8107 here and 8106
+        ' under "Total Physical Memory", while 8,589,934,592 bytes shows 8192 on both lines.
         physicalMemoryMB = CInt(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024)
 
         StringToCopy = StringToCopy & "Memory: " & physicalMemoryMB.ToString & "MB RAM" & ControlChars.CrLf & "Total Physical Memory: " & Int(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Total Virtual Memory: " & Int(My.Computer.Info.TotalVirtualMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Available Virtual Memory: " & Int(My.Computer.Info.AvailableVirtualMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf & "Available Physical Memory: " & Int(My.Computer.Info.AvailablePhysicalMemory / 1024 / 1024).ToString & " MB RAM" & ControlChars.CrLf
